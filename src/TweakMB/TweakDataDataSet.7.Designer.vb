@@ -1,0 +1,467 @@
+Option Strict Off
+Option Explicit On
+
+Namespace TweakMB
+Partial Public Class TweakDataDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class WB_Native_1143_SpecialDataTable
+        Inherits Global.System.Data.TypedTableBase(Of WB_Native_1143_SpecialRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tweak_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTweak_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WB_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWB_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As WB_Native_1143_SpecialRow
+            Get
+                Return CType(Me.Rows(index),WB_Native_1143_SpecialRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddWB_Native_1143_SpecialRow(ByVal row As WB_Native_1143_SpecialRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddWB_Native_1143_SpecialRow(ByVal Tweak_Name As String, ByVal WB_Native_1143 As String) As WB_Native_1143_SpecialRow
+            Dim rowWB_Native_1143_SpecialRow As WB_Native_1143_SpecialRow = CType(Me.NewRow,WB_Native_1143_SpecialRow)
+            Dim columnValuesArray() As Object = New Object() {Tweak_Name, WB_Native_1143}
+            rowWB_Native_1143_SpecialRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowWB_Native_1143_SpecialRow)
+            Return rowWB_Native_1143_SpecialRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByTweak_Name(ByVal Tweak_Name As String) As WB_Native_1143_SpecialRow
+            Return CType(Me.Rows.Find(New Object() {Tweak_Name}),WB_Native_1143_SpecialRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As WB_Native_1143_SpecialDataTable = CType(MyBase.Clone,WB_Native_1143_SpecialDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New WB_Native_1143_SpecialDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnTweak_Name = MyBase.Columns("Tweak Name")
+            Me.columnWB_Native_1143 = MyBase.Columns("WB_Native_1143")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnTweak_Name = New Global.System.Data.DataColumn("Tweak Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTweak_Name)
+            Me.columnWB_Native_1143 = New Global.System.Data.DataColumn("WB_Native_1143", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWB_Native_1143)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTweak_Name}, true))
+            Me.columnTweak_Name.AllowDBNull = false
+            Me.columnTweak_Name.Unique = true
+            Me.columnTweak_Name.MaxLength = 255
+            Me.columnWB_Native_1143.MaxLength = 536870910
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewWB_Native_1143_SpecialRow() As WB_Native_1143_SpecialRow
+            Return CType(Me.NewRow,WB_Native_1143_SpecialRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New WB_Native_1143_SpecialRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(WB_Native_1143_SpecialRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent WB_Native_1143_SpecialRowChanged(Me, New WB_Native_1143_SpecialRowChangeEvent(CType(e.Row,WB_Native_1143_SpecialRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent WB_Native_1143_SpecialRowChanging(Me, New WB_Native_1143_SpecialRowChangeEvent(CType(e.Row,WB_Native_1143_SpecialRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent WB_Native_1143_SpecialRowDeleted(Me, New WB_Native_1143_SpecialRowChangeEvent(CType(e.Row,WB_Native_1143_SpecialRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent WB_Native_1143_SpecialRowDeleting(Me, New WB_Native_1143_SpecialRowChangeEvent(CType(e.Row,WB_Native_1143_SpecialRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveWB_Native_1143_SpecialRow(ByVal row As WB_Native_1143_SpecialRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As TweakDataDataSet = New TweakDataDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "WB_Native_1143_SpecialDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class WFS_Native_1143DataTable
+        Inherits Global.System.Data.TypedTableBase(Of WFS_Native_1143Row)
+        
+        Private columnTweak_Name As Global.System.Data.DataColumn
+        
+        Private columnField_IDs_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnExpected_Field_Counts_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnLine_IDs_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnModule_Files_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnLines_To_Skip_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnDefault_Values_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnLabel_Text_WFS_Native_1143 As Global.System.Data.DataColumn
+        
+        Private columnIgnore_Line_IDs As Global.System.Data.DataColumn
+        
+        Private columnPanel_Name As Global.System.Data.DataColumn
+        
+        Private columnControl_Name As Global.System.Data.DataColumn
+        
+        Private columnRow_Name As Global.System.Data.DataColumn
+        
+        Private columnColumn_Name_Current As Global.System.Data.DataColumn
+        
+        Private columnColumn_Name_Default As Global.System.Data.DataColumn
+        
+        Private columnIs_Special As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "WFS_Native_1143"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tweak_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTweak_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Field_IDs_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnField_IDs_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Expected_Field_Counts_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpected_Field_Counts_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Line_IDs_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLine_IDs_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Module_Files_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModule_Files_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Lines_To_Skip_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLines_To_Skip_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Default_Values_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDefault_Values_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Label_Text_WFS_Native_1143Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabel_Text_WFS_Native_1143
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Ignore_Line_IDsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIgnore_Line_IDs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Panel_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPanel_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Control_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnControl_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRow_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Column_Name_CurrentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColumn_Name_Current
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Column_Name_DefaultColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColumn_Name_Default
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Is_SpecialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIs_Special
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As WFS_Native_1143Row
+            Get
+                Return CType(Me.Rows(index),WFS_Native_1143Row)
+            End Get
+        End Property
+        
+        Public Event WFS_Native_1143RowChanging As WFS_Native_1143RowChangeEventHandler
+        
+        Public Event WFS_Native_1143RowChanged As WFS_Native_1143RowChangeEventHandler
+        
+        Public Event WFS_Native_1143RowDeleting As WFS_Native_1143RowChangeEventHandler
+        
+        Public Event WFS_Native_1143RowDeleted As WFS_Native_1143RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddWFS_Native_1143Row(ByVal row As WFS_Native_1143Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddWFS_Native_1143Row( _
+                    ByVal Tweak_Name As String,  _
+                    ByVal Field_IDs_WFS_Native_1143 As Double,  _
+                    ByVal Expected_Field_Counts_WFS_Native_1143 As Double,  _
+                    ByVal Line_IDs_WFS_Native_1143 As String,  _
+                    ByVal Module_Files_WFS_Native_1143 As String,  _
+                    ByVal Lines_To_Skip_WFS_Native_1143 As Double,  _
+                    ByVal Default_Values_WFS_Native_1143 As String,  _
+                    ByVal Label_Text_WFS_Native_1143 As String,  _
+                    ByVal Ignore_Line_IDs As String,  _
+                    ByVal Panel_Name As String,  _
+                    ByVal Control_Name As String,  _
+                    ByVal Row_Name As String,  _
+                    ByVal Column_Name_Current As String,  _
+                    ByVal Column_Name_Default As String,  _
+                    ByVal Is_Special As Boolean) As WFS_Native_1143Row
+            Dim rowWFS_Native_1143Row As WFS_Native_1143Row = CType(Me.NewRow,WFS_Native_1143Row)
+            Dim columnValuesArray() As Object = New Object() {Tweak_Name, Field_IDs_WFS_Native_1143, Expected_Field_Counts_WFS_Native_1143, Line_IDs_WFS_Native_1143, Module_Files_WFS_Native_1143, Lines_To_Skip_WFS_Native_1143, Default_Values_WFS_Native_1143, Label_Text_WFS_Native_1143, Ignore_Line_IDs, Panel_Name, Control_Name, Row_Name, Column_Name_Current, Column_Name_Default, Is_Special}
+            rowWFS_Native_1143Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowWFS_Native_1143Row)
+            Return rowWFS_Native_1143Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As WFS_Native_1143DataTable = CType(MyBase.Clone,WFS_Native_1143DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New WFS_Native_1143DataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnTweak_Name = MyBase.Columns("Tweak Name")
+            Me.columnField_IDs_WFS_Native_1143 = MyBase.Columns("Field IDs_WFS_Native_1143")
+            Me.columnExpected_Field_Counts_WFS_Native_1143 = MyBase.Columns("Expected Field Counts_WFS_Native_1143")
+            Me.columnLine_IDs_WFS_Native_1143 = MyBase.Columns("Line IDs_WFS_Native_1143")
+            Me.columnModule_Files_WFS_Native_1143 = MyBase.Columns("Module Files_WFS_Native_1143")
+            Me.columnLines_To_Skip_WFS_Native_1143 = MyBase.Columns("Lines To Skip_WFS_Native_1143")
+            Me.columnDefault_Values_WFS_Native_1143 = MyBase.Columns("Default Values_WFS_Native_1143")
+            Me.columnLabel_Text_WFS_Native_1143 = MyBase.Columns("Label Text_WFS_Native_1143")
+            Me.columnIgnore_Line_IDs = MyBase.Columns("Ignore Line IDs")
+            Me.columnPanel_Name = MyBase.Columns("Panel Name")
+            Me.columnControl_Name = MyBase.Columns("Control Name")
+            Me.columnRow_Name = MyBase.Columns("Row Name")
+            Me.columnColumn_Name_Current = MyBase.Columns("Column Name Current")
+            Me.columnColumn_Name_Default = MyBase.Columns("Column Name Default")
+            Me.columnIs_Special = MyBase.Columns("Is Special")
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

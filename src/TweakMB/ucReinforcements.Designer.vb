@@ -1,0 +1,86 @@
+Namespace TweakMB
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ucReinforcements
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucReinforcements))
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.gridReinforcements = New System.Windows.Forms.DataGridView()
+        Me.gridControls = New TweakMB.ucGridControls()
+        CType(Me.gridReinforcements, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label2
+        '
+        Me.Label2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(-1, -1)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(609, 89)
+        Me.Label2.TabIndex = 55
+        Me.Label2.Text = resources.GetString("Label2.Text")
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'gridReinforcements
+        '
+        Me.gridReinforcements.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.gridReinforcements.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.gridReinforcements.Location = New System.Drawing.Point(-1, 158)
+        Me.gridReinforcements.Name = "gridReinforcements"
+        Me.gridReinforcements.Size = New System.Drawing.Size(609, 310)
+        Me.gridReinforcements.TabIndex = 223
+        '
+        'gridControls
+        '
+        Me.gridControls.BackColor = System.Drawing.SystemColors.Control
+        Me.gridControls.Location = New System.Drawing.Point(9, 92)
+        Me.gridControls.Name = "gridControls"
+        Me.gridControls.Size = New System.Drawing.Size(588, 60)
+        Me.gridControls.TabIndex = 226
+        '
+        'ucReinforcements
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Controls.Add(Me.gridControls)
+        Me.Controls.Add(Me.gridReinforcements)
+        Me.Controls.Add(Me.Label2)
+        Me.Name = "ucReinforcements"
+        Me.Size = New System.Drawing.Size(607, 467)
+        CType(Me.gridReinforcements, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents gridReinforcements As System.Windows.Forms.DataGridView
+    Friend WithEvents gridControls As ucGridControls
+
+End Class
+End Namespace
