@@ -709,7 +709,7 @@ Module DatabaseTest
         Dim partyTemplatesWriter As New PartyTemplateTweaksWriter       'parties
         writer = partyTemplatesWriter.MasterPartyTemplates(ModuleData, writer)
         Dim masterSlaveWriter As New MasterSlaveTweaksWriter(writer)    'Master/Slave
-        writer = masterSlaveWriter.MasterMasterSlaveTweaks()
+        writer = masterSlaveWriter.ProcessMasterTweaks()
         Dim mapSizeWriter As New MapSizeTweaksWriter                    'Map size
         writer = mapSizeWriter.MasterMapSizeTweaks(writer, TweakData, TweakDataSpecial, ModuleData)
         Dim calculationWriter As New CalculationTweaksWriter            'calculations

@@ -288,6 +288,136 @@ Partial Public Class Tweak
             End Get
         End Property
 
+        ''' <summary>
+        ''' Default stack of tutorial daggers for the selected version. It is 21 for every listed
+        ''' entry and 0 for unlisted text.
+        ''' </summary>
+        Public ReadOnly Property TutorialDaggersField() As Integer
+            Get
+                If frmMain.modType = "WARBAND:  Native 1.143  (default)" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Native 1.134" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  1257 AD 0.95pre10" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Brytenwalda 1.332" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Custom Commander 1.326" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Diplomacy 3.3.2" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Floris Mod Pack 2.30" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Floris Mod Pack 2.40" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.204" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.205" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then
+                    Return 21
+
+                    '########################  EXPANSION 2  ##########################
+
+                ElseIf frmMain.modType = "WF&S:  Native 1.138 - 1.139  (default)" Then
+                    Return 21
+
+                    '########################  FIRST GAME  ###########################
+
+                ElseIf frmMain.modType = "M&B:  Native 1.011  (default)" Then
+                    Return 21
+
+                End If
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Default stack of war darts for the selected version. It is 23 for every listed entry and
+        ''' 0 for unlisted text.
+        ''' </summary>
+        Public ReadOnly Property WarDartsField() As Integer
+            Get
+                If frmMain.modType = "WARBAND:  Native 1.143  (default)" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Native 1.134" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  1257 AD 0.95pre10" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Brytenwalda 1.332" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Custom Commander 1.326" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Diplomacy 3.3.2" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Floris Mod Pack 2.30" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Floris Mod Pack 2.40" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.204" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.205" Then
+                    Return 23
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then
+                    Return 23
+
+                    '########################  EXPANSION 2  ##########################
+
+                ElseIf frmMain.modType = "WF&S:  Native 1.138 - 1.139  (default)" Then
+                    Return 23
+
+                    '########################  FIRST GAME  ###########################
+
+                ElseIf frmMain.modType = "M&B:  Native 1.011  (default)" Then
+                    Return 23
+
+                End If
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Default stack of cartridges for the selected version. It is 21 for every listed entry
+        ''' and 0 for unlisted text. As with the other properties here, a caller cannot tell a real
+        ''' stack size from an unknown version except by the 0.
+        ''' </summary>
+        Public ReadOnly Property CartridgesField() As Integer
+            Get
+                If frmMain.modType = "WARBAND:  Native 1.143  (default)" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Native 1.134" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  1257 AD 0.95pre10" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Brytenwalda 1.332" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Custom Commander 1.326" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Diplomacy 3.3.2" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Floris Mod Pack 2.30" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Floris Mod Pack 2.40" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.204" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.205" Then
+                    Return 21
+                ElseIf frmMain.modType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then
+                    Return 21
+
+                    '########################  EXPANSION 2  ##########################
+
+                ElseIf frmMain.modType = "WF&S:  Native 1.138 - 1.139  (default)" Then
+                    Return 21
+
+                    '########################  FIRST GAME  ###########################
+
+                ElseIf frmMain.modType = "M&B:  Native 1.011  (default)" Then
+                    Return 21
+
+                End If
+            End Get
+        End Property
+
     End Structure
 
 End Class

@@ -563,5 +563,92 @@ Partial Public Class TweakDataDataSet
         xs.Add(dsSchema)
         Return type
     End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub Add_Meet_To_Menu_TownRowChangeEventHandler(ByVal sender As Object, ByVal e As Add_Meet_To_Menu_TownRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub Add_Meet_To_Menu_VillageRowChangeEventHandler(ByVal sender As Object, ByVal e As Add_Meet_To_Menu_VillageRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub Tavern_Keepers_Buy_PrisonersRowChangeEventHandler(ByVal sender As Object, ByVal e As Tavern_Keepers_Buy_PrisonersRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub MB_Native_1011RowChangeEventHandler(ByVal sender As Object, ByVal e As MB_Native_1011RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub MB_Native_1011_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As MB_Native_1011_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Native_1143RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Native_1143RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Native_1143_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Native_1143_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WFS_Native_1143RowChangeEventHandler(ByVal sender As Object, ByVal e As WFS_Native_1143RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WFS_Native_1143_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WFS_Native_1143_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_ProphecyOfPendor_342RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_ProphecyOfPendor_342RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_ProphecyOfPendor_342_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_ProphecyOfPendor_342_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Brytenwalda_138RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Brytenwalda_138RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Brytenwalda_138_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Brytenwalda_138_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Floris_240RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Floris_240RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Floris_240_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Floris_240_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Diplomacy_41RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Diplomacy_41RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Diplomacy_41_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Diplomacy_41_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_SoD_390RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_SoD_390RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Sod_390_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Sod_390_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_1257AD_R65RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_1257AD_R65RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_1257AD_R65_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_1257AD_R65_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Diplomacy_42RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Diplomacy_42RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Diplomacy_42_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Diplomacy_42_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_NE_0586RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_NE_0586RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_NE_0586_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_NE_0586_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Brytenwalda_139RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Brytenwalda_139RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Brytenwalda_139_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Brytenwalda_139_SpecialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Floris_250RowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Floris_250RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub WB_Floris_250_SpecialRowChangeEventHandler(ByVal sender As Object, ByVal e As WB_Floris_250_SpecialRowChangeEvent)
 End Class
 End Namespace

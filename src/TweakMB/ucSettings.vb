@@ -174,12 +174,12 @@ Public Class ucSettings
     End Function
 
     ''' <summary>
-    ''' Requires TweakData.mdb beside the executable. Loading continues only if okToLoad is True
+    ''' Requires TweakData.xml beside the executable. Loading continues only if okToLoad is True
     ''' once ModPreLoad closes, and only if a folder is chosen. modType is taken from modTypeTemp
     ''' only after a folder is picked, so cancelling keeps the previous type.
     ''' </summary>
     Public Function LoadModule() As Boolean
-        Dim databaseFilePath As String = appPath & "\TweakData.mdb"
+        Dim databaseFilePath As String = appPath & "\TweakData.xml"
         If File.Exists(databaseFilePath) = True Then
             ModPreLoad.ShowDialog(Me)
             If okToLoad = True Then
@@ -230,7 +230,7 @@ Public Class ucSettings
                 End If
             End If
         Else
-            MsgBox("Error: Tweak database file not found.  Please verify that all TweakMB files have been extracted to the same folder, and that the TweakData.mdb file is present in the same folder as the TweakMB application (" & appPath & ").  Also verify that TweakMB is not being run directly out of the ZIP file.", MsgBoxStyle.Critical)
+            MsgBox("Error: Tweak database file not found.  Please verify that all TweakMB files have been extracted to the same folder, and that the TweakData.xml file is present in the same folder as the TweakMB application (" & appPath & ").  Also verify that TweakMB is not being run directly out of the ZIP file.", MsgBoxStyle.Critical)
         End If
 
     End Function

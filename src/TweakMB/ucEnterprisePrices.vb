@@ -1,0 +1,5 @@
+Namespace TweakMB
+Public Class ucEnterprisePrices
+
+End Class
+End Namespace

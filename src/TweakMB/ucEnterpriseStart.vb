@@ -1,0 +1,5 @@
+Namespace TweakMB
+Public Class ucEnterpriseStart
+
+End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace TweakMB
+Public Class ucMisc
+
+End Class
+End Namespace

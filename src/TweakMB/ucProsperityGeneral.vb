@@ -1,0 +1,5 @@
+Namespace TweakMB
+Public Class ucProsperityGeneral
+
+End Class
+End Namespace

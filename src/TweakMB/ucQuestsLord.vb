@@ -1,0 +1,8 @@
+Namespace TweakMB
+Public Class ucQuestsLord
+Private Sub gridQuestsLord_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles gridQuestsLord.CellValidating
+    ' Days until a quest is offered again cannot be negative.
+    GridSetup.DoGridValidation(CType(sender, DataGridView), e, 0, Int32.MaxValue)
+End Sub
+End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace TweakMB
+Public Class ucTaxInefficiency
+
+End Class
+End Namespace
