@@ -1,5 +1,3 @@
-Imports TweakMB
-
 ' The program's own start: My.MyApplication makes the default instance frmMain its main form, and
 ' frmMain's Load adds every panel and opens the tree.
 Public Class StartTests

@@ -67,27 +67,27 @@ Public Class ModPreLoad
         ListBox1.Items.Clear()
 
         If frmMain.warbandModule Then
-            ListBox1.Items.Add("Native 1.143  (default)")
-            ListBox1.Items.Add("Native 1.134")
-            ListBox1.Items.Add("1257 AD 0.95pre10")
-            ListBox1.Items.Add("Brytenwalda 1.332")
-            ListBox1.Items.Add("Custom Commander 1.326")
-            ListBox1.Items.Add("Diplomacy 3.3.2")
-            ListBox1.Items.Add("Floris Mod Pack 2.30")
+            ListBox1.Items.Add("Native 1.143")
+            ListBox1.Items.Add("1257 AD SVN Rev 65")
+            ListBox1.Items.Add("Diplomacy 4.1")
+            ListBox1.Items.Add("Diplomacy 4.2")
+            ListBox1.Items.Add("Floris Mod Pack 2.50")
             ListBox1.Items.Add("Floris Mod Pack 2.40")
-            ListBox1.Items.Add("Prophesy of Pendor 3.204")
-            ListBox1.Items.Add("Prophesy of Pendor 3.205")
-            ListBox1.Items.Add("Prophesy of Pendor 3.3 - 3.301")
-            ' A saved index must be -1 or below this edition's item count, or the setter throws.
-            ' Changing it fires SelectedIndexChanged, which fills the notes.
-            ListBox1.SelectedIndex = frmMain.panSettings.indexLastSelectedModWarband
+            ListBox1.Items.Add("Brytenwalda 1.38")
+            ListBox1.Items.Add("Brytenwalda 1.39")
+            ListBox1.Items.Add("Native Expansion .586")
+            ListBox1.Items.Add("Prophesy of Pendor 3.42")
+            ListBox1.Items.Add("Sword of Damocles: Warlords 3.90")
+            ' A saved index that no longer fits this edition's list is not used. Changing it fires
+            ' SelectedIndexChanged, which fills the notes.
+            If frmMain.panSettings.indexLastSelectedModWarband < ListBox1.Items.Count Then ListBox1.SelectedIndex = frmMain.panSettings.indexLastSelectedModWarband
         ElseIf frmMain.wfasModule Then
-            ListBox1.Items.Add("Native 1.138 - 1.139  (default)")
-            ListBox1.SelectedIndex = frmMain.panSettings.indexLastSelectedModWFAS
+            ListBox1.Items.Add("Native 1.143")
+            If frmMain.panSettings.indexLastSelectedModWFAS < ListBox1.Items.Count Then ListBox1.SelectedIndex = frmMain.panSettings.indexLastSelectedModWFAS
 
         Else
-            ListBox1.Items.Add("Native 1.011  (default)")
-            ListBox1.SelectedIndex = frmMain.panSettings.indexLastSelectedModVanilla
+            ListBox1.Items.Add("Native 1.011")
+            If frmMain.panSettings.indexLastSelectedModVanilla < ListBox1.Items.Count Then ListBox1.SelectedIndex = frmMain.panSettings.indexLastSelectedModVanilla
         End If
 
         ' Reset on each show so closing by the title bar counts as not loading.

@@ -77,7 +77,7 @@ Partial Public Class Tweak
                 Select Case modType
                     ' The two Native Warband keys return identical text. Each still needs its own
                     ' Case because matching is by exact string.
-                    Case "WARBAND:  Native 1.143  (default)"
+                    Case "WARBAND:  Native 1.143"
                         Return "All tweaks should be working with Warband Native!"
                     Case "WARBAND:  Native 1.134"
                         Return "All tweaks should be working with Warband Native!"
@@ -186,11 +186,11 @@ Partial Public Class Tweak
                                "5)  Enemy run-away time (not sure which one the mod uses)"
                     ' WF&S and M&B keys share this lookup with the Warband keys. The prefix before
                     ' the colon is part of the key, not a separate field.
-                    Case "WF&S:  Native 1.143  (default)"
+                    Case "WF&S:  Native 1.143"
                         Return "Most of the WF&S tweaks should be working with 1.143, although there may still be a few that are disabled."
                     Case "WF&S:  Native 1.138 - 1.139"
                         Return "The vast majority of WF&S tweaks will be disabled until the module system is released. However, a small handful of tweaks are currently working, including battle continuation, disable companion complaints/leaving, party size/morale, tavern keepers buy prisoners, and faction colors."
-                    Case "M&B:  Native 1.011  (default)"
+                    Case "M&B:  Native 1.011"
                         Return "Most tweaks should be working with M&B Native. Some Warband-only tweaks will be disabled (ie, enterprise tweaks, fief income tweaks, etc)."
                     ' This placeholder is returned for Nothing or an empty string as well as for
                     ' any unlisted mod. Select Case compares a Nothing String as equal to "", and

@@ -1,0 +1,56 @@
+' Sets what Load Module, ModPreLoad and the folder dialog set, on a temp copy of a stand-in module
+' from stubs/modules, then runs the program's own load.
+Public Module ModuleLoad
+    Public ReadOnly Property MainForm As frmMain
+        Get
+            Dim form As frmMain = Global.My.MyProject.Forms.frmMain
+            If Not form.Visible Then form.Show()
+            Return form
+        End Get
+    End Property
+
+    Public Function CopyStandIn(ByVal folderName As String) As String
+        Dim source As String = Path.Combine(StubsFolder(), "modules", folderName)
+        Dim target As String = Path.Combine(Path.GetTempPath(), "TweakMBTest_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(target)
+        For Each file In Directory.GetFiles(source)
+            IO.File.Copy(file, Path.Combine(target, Path.GetFileName(file)))
+        Next
+        Return target
+    End Function
+
+    Public Sub LoadModule(ByVal modulePath As String, ByVal modType As String, Optional ByVal warband As Boolean = True, Optional ByVal wfas As Boolean = False)
+        Dim form As frmMain = MainForm
+        form.warbandModule = warband
+        form.wfasModule = wfas
+        form.modTypeTemp = modType
+        form.modType = form.modTypeTemp
+        form.modulePath = modulePath
+        form.moduleName = Path.GetFileName(modulePath)
+        DatabaseTest.MasterDatabase(False)
+        form.moduleLoaded = True
+    End Sub
+
+    Public Function DisabledTweaks() As DataTable
+        Return CType(Global.My.MyProject.Forms.LoadingProgress.gridDisabledTweaks.DataSource, DataTable)
+    End Function
+
+    Public Function DisabledReasonOf(ByVal tweakName As String) As String
+        For Each row As DataRow In DisabledTweaks().Rows
+            If row.Item("Tweak ID") = tweakName Then Return row.Item("Disabled Reason")
+        Next
+        Return Nothing
+    End Function
+
+    Public Sub ReplaceInFile(ByVal file As String, ByVal oldText As String, ByVal newText As String)
+        IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace(oldText, newText))
+    End Sub
+
+    Private Function StubsFolder() As String
+        Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(folder, "stubs"))
+            folder = Path.GetDirectoryName(folder.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        Return Path.Combine(folder, "stubs")
+    End Function
+End Module
