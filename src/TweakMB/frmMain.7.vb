@@ -58,11 +58,14 @@ Partial Public Class frmMain
                 'Backup the files that will be tweaked   
                 BackupFiles(True)
 
-                'Save changes from all tweak sections into the correct TemporaryValues.xml file; the temporary values will be used through various methods during the file tweaking process.
-                MasterSaveChanges()
+                ' Nothing is saved when the backup failed and the user chose not to go on without it.
+                If continueSave Then
+                    'Save changes from all tweak sections into the correct TemporaryValues.xml file; the temporary values will be used through various methods during the file tweaking process.
+                    MasterSaveChanges()
 
-                'Tweak rewritable files.
-                MasterDatabase(True)
+                    'Tweak rewritable files.
+                    MasterDatabase(True)
+                End If
             End If
         Else
 
