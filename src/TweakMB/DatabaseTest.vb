@@ -879,7 +879,7 @@ Module DatabaseTest
         ' Grids with at most one row are left as they are. Sorting uses the first displayed
         ' column, so hidden leading columns are skipped.
         If curGrid.Rows.Count > 1 Then
-            Dim firstCol As Integer = curGrid.FirstDisplayedCell.ColumnIndex
+            Dim firstCol As Integer = curGrid.Columns.Cast(Of DataGridViewColumn).Where(Function(col) col.Visible).OrderBy(Function(col) col.DisplayIndex).First().Index
             Dim firstColObject As DataGridViewColumn = curGrid.Columns.Item(firstCol)
             curGrid.Sort(firstColObject, ComponentModel.ListSortDirection.Ascending)
 

@@ -619,8 +619,9 @@ Module GridSetup
             .Columns("Tweak ID").Visible = True
 
             ' "Base stat data" is editable but hidden. The user changes it through the "Base stat"
-            ' combo bound to it.
-            .Columns("Base stat data").Visible = False
+            ' combo bound to it. Under Mono a second binding makes no column of its own for it once the
+            ' combo is on the grid.
+            If .Columns.Contains("Base stat data") Then .Columns("Base stat data").Visible = False
             .Columns("Line Index").Visible = False
 
             .Columns("Party skill (original)").Visible = False

@@ -46,6 +46,7 @@ Partial Class LoadingProgress
         Me.gridDisabledTweaks.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.gridDisabledTweaks.AllowUserToAddRows = False
         Me.gridDisabledTweaks.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.gridDisabledTweaks.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.gridDisabledTweaks.Location = New System.Drawing.Point(12, 169)

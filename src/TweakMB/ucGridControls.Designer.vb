@@ -44,7 +44,7 @@ Partial Class ucGridControls
         Me.lblRestoreOriginalValues.Name = "lblRestoreOriginalValues"
         Me.lblRestoreOriginalValues.Size = New System.Drawing.Size(406, 30)
         Me.lblRestoreOriginalValues.TabIndex = 1
-        Me.lblRestoreOriginalValues.Text = "Puts every value in the grid below back to the one read from the module files."
+        Me.lblRestoreOriginalValues.Text = "Puts the values read from the module back into the grid."
         Me.lblRestoreOriginalValues.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'ucGridControls

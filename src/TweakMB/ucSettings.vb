@@ -149,9 +149,10 @@ Public Class ucSettings
     End Sub
 
     ''' <summary>
-    ''' Walks back from the end, collecting characters until it has taken a backslash, then drops
-    ''' that backslash. For example, "C:\Mods\Native" gives "Native". A path ending in "\" gives an
-    ''' empty name. The path must contain a backslash, or Mid is reached with position 0 and throws.
+    ''' Walks back from the end, collecting characters until it has taken a backslash (or the
+    ''' system's own separator, "/" under Mono), then drops it. For example, "C:\Mods\Native" gives
+    ''' "Native". A path ending in a separator gives an empty name. The path must contain one, or Mid
+    ''' is reached with position 0 and throws.
     ''' </summary>
     Public Function GetFolderNameFromPath(ByVal filePath As String) As String
 
@@ -165,7 +166,7 @@ Public Class ucSettings
             strPiece = Mid(filePath, i, 1)
             folderName = strPiece & folderName
             i = i - 1
-        Loop Until strPiece = "\"
+        Loop Until strPiece = "\" Or strPiece = IO.Path.DirectorySeparatorChar
         folderName = folderName.Substring(1, Len(folderName) - 1)
 
 
