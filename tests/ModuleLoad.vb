@@ -46,6 +46,31 @@ Public Module ModuleLoad
         IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace(oldText, newText))
     End Sub
 
+    ' What btnSaveChanges_Click does once the user has answered Yes.
+    Public Sub SaveChanges()
+        Global.My.MyProject.Forms.LoadingProgress.ResetProgress()
+        MainForm.BackupFiles(True)
+        If MainForm.continueSave Then
+            DatabaseTest.MasterSaveChanges()
+            DatabaseTest.MasterDatabase(True)
+        End If
+    End Sub
+
+    ' Runs a private step of the program's own class, the one its dialog-bound caller runs next.
+    Public Function CallPrivate(ByVal target As Object, ByVal methodName As String, ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(methodName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Function
+
+    Public Sub SetPrivate(ByVal target As Object, ByVal fieldName As String, ByVal value As Object)
+        target.GetType().GetField(fieldName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
+    End Sub
+
+    Public Function FieldOfLine(ByVal file As String, ByVal lineID As String, ByVal linesToSkip As Integer, ByVal fieldID As Integer) As String
+        Dim lines As String() = IO.File.ReadAllLines(file)
+        Dim anchor As Integer = Array.FindIndex(lines, Function(line) line.Contains(lineID))
+        Return DatabaseTest.FindTweakValueInLineSpecial(fieldID, lines(anchor + linesToSkip))
+    End Function
+
     Private Function StubsFolder() As String
         Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(folder, "stubs"))
