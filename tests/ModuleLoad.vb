@@ -71,6 +71,35 @@ Public Module ModuleLoad
         Return DatabaseTest.FindTweakValueInLineSpecial(fieldID, lines(anchor + linesToSkip))
     End Function
 
+    ' Answers the program's message boxes (MsgBox) while a step runs, and returns their texts.
+    Public Function AnswerMessageBoxes(ByVal stepToRun As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If openForm.GetType().Name.Contains("MessageBox") Then
+                                           texts.Add(String.Join(" ", openForm.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(openForm)))))
+                                           openForm.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            stepToRun()
+        Finally
+            timer.Stop()
+        End Try
+        Return texts
+    End Function
+
+    Public Sub CopyExtraFilesBesideProgram()
+        Dim target As String = Path.Combine(MainForm.panSettings.appPath, "Extra Files")
+        Directory.CreateDirectory(target)
+        For Each file In Directory.GetFiles(Path.Combine(StubsFolder(), "Extra Files"))
+            IO.File.Copy(file, Path.Combine(target, Path.GetFileName(file)), True)
+        Next
+    End Sub
+
     Private Function StubsFolder() As String
         Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(folder, "stubs"))
