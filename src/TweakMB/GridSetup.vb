@@ -610,6 +610,9 @@ Module GridSetup
             newTable.Columns.Add(col)
         Next
 
+        ' Under Mono a binding makes no column of its own for "Base stat data" while the combo bound to
+        ' it is on the grid, so the combo comes off first and is added again below.
+        If ColumnOnGrid(frmMain.panSkills.gridSkills, "Base stat") Then frmMain.panSkills.gridSkills.Columns.Remove("Base stat")
         FinishGridSetup(frmMain.panSkills.gridSkills, newTable)
 
 
@@ -619,9 +622,8 @@ Module GridSetup
             .Columns("Tweak ID").Visible = True
 
             ' "Base stat data" is editable but hidden. The user changes it through the "Base stat"
-            ' combo bound to it. Under Mono a second binding makes no column of its own for it once the
-            ' combo is on the grid.
-            If .Columns.Contains("Base stat data") Then .Columns("Base stat data").Visible = False
+            ' combo bound to it.
+            .Columns("Base stat data").Visible = False
             .Columns("Line Index").Visible = False
 
             .Columns("Party skill (original)").Visible = False
