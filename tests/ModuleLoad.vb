@@ -35,9 +35,9 @@ Public Module ModuleLoad
         Return CType(Global.My.MyProject.Forms.LoadingProgress.gridDisabledTweaks.DataSource, DataTable)
     End Function
 
-    Public Function DisabledReasonOf(ByVal tweakName As String) As String
+    Public Function DisabledReasonOf(ByVal tweakName As String, Optional ByVal column As String = "Disabled Reason") As String
         For Each row As DataRow In DisabledTweaks().Rows
-            If row.Item("Tweak ID") = tweakName Then Return row.Item("Disabled Reason")
+            If row.Item("Tweak ID") = tweakName Then Return row.Item(column)
         Next
         Return Nothing
     End Function
