@@ -11,6 +11,18 @@ Public Class EditionTests
     End Sub
 
     <Fact>
+    Public Sub WithFireAndSwordNativeLoadsItsValues()
+        ModuleLoad.LoadModule(ModuleLoad.CopyStandIn("WFS_Native"), "WF&S:  Native 1.143", warband:=False, wfas:=True)
+        Dim form As frmMain = ModuleLoad.MainForm
+
+        ' A WF&S-only party size, which Warband's table lists as not supported.
+        Assert.True(form.panPartySize.numBasePartySizeGood.Enabled)
+        Assert.Equal(12D, form.panPartySize.numBasePartySizeGood.Value)
+        Assert.True(form.panBattlesContinue.btnEnableBattleContinuation.Enabled)
+        Assert.False(form.panChooseQuestFromMenu.btnEnableChooseQuestFromMenu.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub FlorisModPack240LoadsItsValues()
         ModuleLoad.LoadModule(ModuleLoad.CopyStandIn("Floris"), "WARBAND:  Floris Mod Pack 2.40")
 
