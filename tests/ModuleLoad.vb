@@ -46,16 +46,6 @@ Public Module ModuleLoad
         IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace(oldText, newText))
     End Sub
 
-    ' What btnSaveChanges_Click does once the user has answered Yes.
-    Public Sub SaveChanges()
-        Global.My.MyProject.Forms.LoadingProgress.ResetProgress()
-        MainForm.BackupFiles(True)
-        If MainForm.continueSave Then
-            DatabaseTest.MasterSaveChanges()
-            DatabaseTest.MasterDatabase(True)
-        End If
-    End Sub
-
     ' Runs a private step of the program's own class, the one its dialog-bound caller runs next.
     Public Function CallPrivate(ByVal target As Object, ByVal methodName As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(methodName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
@@ -71,15 +61,17 @@ Public Module ModuleLoad
         Return DatabaseTest.FindTweakValueInLineSpecial(fieldID, lines(anchor + linesToSkip))
     End Function
 
-    ' Answers the program's message boxes (MsgBox) while a step runs, and returns their texts.
-    Public Function AnswerMessageBoxes(ByVal stepToRun As Action) As List(Of String)
+    ' Answers the program's message boxes (MsgBox) while a step runs, and returns their texts. With an answer,
+    ' the box's own button of that name is pressed; else the box is closed.
+    Public Function AnswerMessageBoxes(ByVal stepToRun As Action, Optional ByVal answer As DialogResult = DialogResult.None) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If openForm.GetType().Name.Contains("MessageBox") Then
                                            texts.Add(String.Join(" ", openForm.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(openForm)))))
-                                           openForm.Close()
+                                           Dim answerButton As Button = openForm.Controls.OfType(Of Button)().FirstOrDefault(Function(b) answer <> DialogResult.None AndAlso b.Text = answer.ToString())
+                                           If answerButton Is Nothing Then openForm.Close() Else answerButton.PerformClick()
                                        End If
                                    Next
                                End Sub

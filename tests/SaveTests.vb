@@ -22,7 +22,9 @@ Public Class SaveTests
         LootersRow(form).Item("Relation gain/loss") = 7
         form.panCompanionManagement.chkWeHangDeserters.Checked = False
         form.panTroopWages.numMountedModifier.Value = 200
-        ModuleLoad.SaveChanges()
+        Dim messages = ModuleLoad.AnswerMessageBoxes(Sub() form.btnSaveChanges.PerformClick(), DialogResult.Yes)
+
+        Assert.Contains("Are you sure you want to save these changes?", messages.Single())
 
         Assert.Contains("Tweaks saved successfully!", Global.My.MyProject.Forms.LoadingProgress.txtLoadingProgress.Text)
         Assert.Equal("70", ModuleLoad.FieldOfLine(Path.Combine(folder, "presentations.txt"), "prsnt_budget_report ", 1, 1237))
