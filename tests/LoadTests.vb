@@ -16,8 +16,7 @@ Public Class LoadTests
         Assert.True(form.panCompanionManagement.chkWeHangDeserters.Enabled)
         Assert.True(form.panCompanionManagement.chkWeHangDeserters.Checked)
         ' A grid row, with its original value kept beside it.
-        Dim town As DataTable = form.panReputationTown.gridRelationTown.DataSource
-        Dim looters As DataRow = town.Select("[" & town.Columns(1).ColumnName & "] = 'Deal with looters - completed successfully'")(0)
+        Dim looters As DataRow = ModuleLoad.LootersRow(form)
         Assert.Equal("5", looters.Item("Relation gain/loss").ToString())
         Assert.Equal("5", looters.Item("Relation gain/loss (original)").ToString())
         ' A calculation tweak: multiplier 5 / divider 3 shows as 166 percent.

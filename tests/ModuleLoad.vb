@@ -42,6 +42,12 @@ Public Module ModuleLoad
         Return Nothing
     End Function
 
+    ' The town reputation grid's row for the looters quest done well.
+    Public Function LootersRow(ByVal form As frmMain) As DataRow
+        Dim town As DataTable = form.panReputationTown.gridRelationTown.DataSource
+        Return town.Select("[" & town.Columns(1).ColumnName & "] = 'Deal with looters - completed successfully'")(0)
+    End Function
+
     Public Sub ReplaceInFile(ByVal file As String, ByVal oldText As String, ByVal newText As String)
         IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace(oldText, newText))
     End Sub

@@ -4,11 +4,6 @@ Public Class SaveTests
     Private Const LootersLine As String = "dlga_mayor_looters_quest_destroyed_2:close_window "
     Private Const DesertersLine As String = "dlga_companion_quitting_response:companion_quitting_no "
 
-    Private Shared Function LootersRow(ByVal form As frmMain) As DataRow
-        Dim town As DataTable = form.panReputationTown.gridRelationTown.DataSource
-        Return town.Select("[" & town.Columns(1).ColumnName & "] = 'Deal with looters - completed successfully'")(0)
-    End Function
-
     <Fact>
     Public Sub SaveWritesChangedValuesAfterBackupAndReloadShowsThem()
         Dim folder As String = ModuleLoad.CopyStandIn("Native")
@@ -19,7 +14,7 @@ Public Class SaveTests
         Dim form As frmMain = ModuleLoad.MainForm
 
         form.panTaxInefficiency.numMaxInefficiency.Value = 70
-        LootersRow(form).Item("Relation gain/loss") = 7
+        ModuleLoad.LootersRow(form).Item("Relation gain/loss") = 7
         form.panCompanionManagement.chkWeHangDeserters.Checked = False
         form.panTroopWages.numMountedModifier.Value = 200
         Dim messages = ModuleLoad.AnswerMessageBoxes(Sub() form.btnSaveChanges.PerformClick(), DialogResult.Yes)
@@ -42,7 +37,7 @@ Public Class SaveTests
         Assert.Equal(conversationBefore, IO.File.ReadAllLines(Path.Combine(backup, "conversation.txt")))
         ' The reload shows the saved values.
         Assert.Equal(70D, form.panTaxInefficiency.numMaxInefficiency.Value)
-        Assert.Equal("7", LootersRow(form).Item("Relation gain/loss").ToString())
+        Assert.Equal("7", ModuleLoad.LootersRow(form).Item("Relation gain/loss").ToString())
         Assert.False(form.panCompanionManagement.chkWeHangDeserters.Checked)
         Assert.Equal(200D, form.panTroopWages.numMountedModifier.Value)
     End Sub
@@ -52,7 +47,7 @@ Public Class SaveTests
         ModuleLoad.LoadModule(ModuleLoad.CopyStandIn("Native"), Native)
         Dim form As frmMain = ModuleLoad.MainForm
         form.panTaxInefficiency.numMaxInefficiency.Value = 70
-        LootersRow(form).Item("Relation gain/loss") = 7
+        ModuleLoad.LootersRow(form).Item("Relation gain/loss") = 7
         form.panCompanionManagement.chkWeHangDeserters.Checked = False
         Dim exportFile As String = Path.GetTempFileName()
         Dim exporter As New TweakExporter
@@ -67,7 +62,7 @@ Public Class SaveTests
         Import(exportFile)
 
         Assert.Equal(70D, form.panTaxInefficiency.numMaxInefficiency.Value)
-        Assert.Equal("7", LootersRow(form).Item("Relation gain/loss").ToString())
+        Assert.Equal("7", ModuleLoad.LootersRow(form).Item("Relation gain/loss").ToString())
         Assert.False(form.panCompanionManagement.chkWeHangDeserters.Checked)
     End Sub
 
@@ -80,7 +75,7 @@ Public Class SaveTests
         Import(importFile)
 
         Assert.Equal(65D, ModuleLoad.MainForm.panTaxInefficiency.numMaxInefficiency.Value)
-        Assert.Equal("5", LootersRow(ModuleLoad.MainForm).Item("Relation gain/loss").ToString())
+        Assert.Equal("5", ModuleLoad.LootersRow(ModuleLoad.MainForm).Item("Relation gain/loss").ToString())
     End Sub
 
     ' What MasterTweakImporter does once its open-file dialog has given the file.
