@@ -17,6 +17,7 @@ Partial Public Class frmMain
         ' File.OpenText throws if skills.txt is missing, before any control or value has been
         ' touched.
         Dim SR As StreamReader = File.OpenText(modulePath & "\skills.txt")
+        Try
         Dim EFCValue As Integer
 
         ' This read only primes the loop. The loop reads again before testing, so the file's first
@@ -451,8 +452,10 @@ Partial Public Class frmMain
             End If
 
         Loop
+        Finally
         ' Closing releases the file handle once the last line has been read.
         SR.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -469,6 +472,7 @@ Partial Public Class frmMain
         ' File.OpenText throws if mission_templates.txt is missing, before any control or value
         ' has been touched.
         Dim SR As StreamReader = File.OpenText(modulePath & "\mission_templates.txt")
+        Try
         Dim EFCValue As Integer
 
         ' As with skills.txt, the first line only primes the loop and is never matched.
@@ -641,8 +645,10 @@ Partial Public Class frmMain
             End If
 
         Loop
+        Finally
         ' Closing releases the file handle once the last line has been read.
         SR.Close()
+        End Try
     End Sub
 
 End Class
