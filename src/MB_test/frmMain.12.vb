@@ -154,112 +154,166 @@ Partial Public Class frmMain
         End If
 
 
-        ' The bandit party min/max reads from here down have no Try. A value that will not
-        ' convert, or that falls outside the control's range, raises out of the method. Every
-        ' later section, including troop recruitment, cattle, quests, colours and skills, is then
-        ' left as designed. Moving these reads further down the method widens what is skipped.
-        ' Wrapping them the way the other fields are wrapped makes each failure local to its own
-        ' control.
-        With panPartySizeBandits
-            .numLootersMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.LootersMin)
-        End With
+        ' The bandit party min/max reads from here down are each read in their own Try. A value
+        ' that will not convert, or that falls outside the control's range, greys out only that
+        ' control, and every later section is still filled.
+        Try
+            With panPartySizeBandits
+                .numLootersMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.LootersMin)
+            End With
+        Catch : panPartySizeBandits.numLootersMin.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numLootersMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.LootersMax)
-        End With
+        Try
+            With panPartySizeBandits
+                .numLootersMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.LootersMax)
+            End With
+        Catch : panPartySizeBandits.numLootersMax.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numManhuntersMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ManhuntersMin)
-        End With
+        Try
+            With panPartySizeBandits
+                .numManhuntersMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ManhuntersMin)
+            End With
+        Catch : panPartySizeBandits.numManhuntersMin.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numManhuntersMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ManhuntersMax)
-        End With
+        Try
+            With panPartySizeBandits
+                .numManhuntersMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ManhuntersMax)
+            End With
+        Catch : panPartySizeBandits.numManhuntersMax.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numSteppeBanditsMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SteppeBanditsMin)
-        End With
+        Try
+            With panPartySizeBandits
+                .numSteppeBanditsMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SteppeBanditsMin)
+            End With
+        Catch : panPartySizeBandits.numSteppeBanditsMin.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numSteppeBanditsMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SteppeBanditsMax)
-        End With
+        Try
+            With panPartySizeBandits
+                .numSteppeBanditsMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SteppeBanditsMax)
+            End With
+        Catch : panPartySizeBandits.numSteppeBanditsMax.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numForestBanditsMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ForestBanditsMin)
-        End With
-        With panPartySizeBandits
-            .numForestBanditsMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ForestBanditsMax)
-        End With
+        Try
+            With panPartySizeBandits
+                .numForestBanditsMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ForestBanditsMin)
+            End With
+        Catch : panPartySizeBandits.numForestBanditsMin.Enabled = False
+        End Try
+        Try
+            With panPartySizeBandits
+                .numForestBanditsMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.ForestBanditsMax)
+            End With
+        Catch : panPartySizeBandits.numForestBanditsMax.Enabled = False
+        End Try
 
-        With panPartySizeBandits
-            .numMountainBanditsMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.MountainBanditsMin)
-        End With
-
-
-        With panPartySizeBandits
-            .numMountainBanditsMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.MountainBanditsMax)
-        End With
-
-
-        With panPartySizeBandits
-            .numSeaRaidersMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SeaRaidersBanditsMin)
-        End With
-
-        With panPartySizeBandits
-            .numSeaRaidersMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SeaRaidersBanditsMax)
-        End With
-
-
-        ' Troop recruitment is read with no Try, like the bandit sizes above. Any conversion or
-        ' range failure ends the whole method at this point.
-        With panTroopRecruitment
-            .numMinRelationForLargeRecruitment.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.MinRelationForLargeRecruitment)
-        End With
-
-
-        With panTroopRecruitment
-            .numMaxTroopsSmallRecruitment.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.MaxTroopsSmallRecruitment)
-        End With
+        Try
+            With panPartySizeBandits
+                .numMountainBanditsMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.MountainBanditsMin)
+            End With
+        Catch : panPartySizeBandits.numMountainBanditsMin.Enabled = False
+        End Try
 
 
-        With panTroopRecruitment
-            .numMinTroopRecruitment.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.MinTroops)
-        End With
+        Try
+            With panPartySizeBandits
+                .numMountainBanditsMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.MountainBanditsMax)
+            End With
+        Catch : panPartySizeBandits.numMountainBanditsMax.Enabled = False
+        End Try
 
 
-        With panTroopRecruitment
-            ' The stored value goes through GetMax together with the control's own Minimum before
-            ' it is assigned. Nothing here limits it against Maximum, and with no Try a result
-            ' above Maximum raises out of the method.
-            .numRelationPerTier.Value = Convert.ToDecimal(GetMax(Tweaks.TroopRecruitment.RelationPerTier, panTroopRecruitment.numRelationPerTier.Minimum))
-        End With
+        Try
+            With panPartySizeBandits
+                .numSeaRaidersMin.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SeaRaidersBanditsMin)
+            End With
+        Catch : panPartySizeBandits.numSeaRaidersMin.Enabled = False
+        End Try
 
-        With panTroopRecruitment
-            .numChanceOfGettingHigherTier.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.ChanceOfGettingHigherTier)
-        End With
-
-        With panTroopRecruitment
-            ' Values below the control's Minimum are raised to Minimum instead of throwing. Values
-            ' above Maximum are not handled this way and still throw. With no Try, that ends the
-            ' method.
-            If Convert.ToDecimal(Tweaks.TroopRecruitment.LargeRecruitmentDivider) >= .numLargeRecruitmentDivider.Minimum Then
-                .numLargeRecruitmentDivider.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.LargeRecruitmentDivider)
-            Else
-                ' The control shows Minimum even though the stored divider is lower. Showing
-                ' Minimum means the page no longer matches the stored number for this one field.
-                .numLargeRecruitmentDivider.Value = .numLargeRecruitmentDivider.Minimum
-            End If
-        End With
+        Try
+            With panPartySizeBandits
+                .numSeaRaidersMax.Value = Convert.ToInt32(Tweaks.BanditPartySizes.SeaRaidersBanditsMax)
+            End With
+        Catch : panPartySizeBandits.numSeaRaidersMax.Enabled = False
+        End Try
 
 
-        With panTroopRecruitment
-            .numLargeRecruitmentAdd.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.LargeRecruitmentAdd)
-        End With
+        ' Troop recruitment is read in a Try per control, like the bandit sizes above. Any
+        ' conversion or range failure greys out only that control.
+        Try
+            With panTroopRecruitment
+                .numMinRelationForLargeRecruitment.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.MinRelationForLargeRecruitment)
+            End With
+        Catch : panTroopRecruitment.numMinRelationForLargeRecruitment.Enabled = False
+        End Try
+
+
+        Try
+            With panTroopRecruitment
+                .numMaxTroopsSmallRecruitment.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.MaxTroopsSmallRecruitment)
+            End With
+        Catch : panTroopRecruitment.numMaxTroopsSmallRecruitment.Enabled = False
+        End Try
+
+
+        Try
+            With panTroopRecruitment
+                .numMinTroopRecruitment.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.MinTroops)
+            End With
+        Catch : panTroopRecruitment.numMinTroopRecruitment.Enabled = False
+        End Try
+
+
+        Try
+            With panTroopRecruitment
+                ' The stored value goes through GetMax together with the control's own Minimum before
+                ' it is assigned. Nothing here limits it against Maximum, and a result above Maximum
+                ' greys out the control.
+                .numRelationPerTier.Value = Convert.ToDecimal(GetMax(Tweaks.TroopRecruitment.RelationPerTier, panTroopRecruitment.numRelationPerTier.Minimum))
+            End With
+        Catch : panTroopRecruitment.numRelationPerTier.Enabled = False
+        End Try
+
+        Try
+            With panTroopRecruitment
+                .numChanceOfGettingHigherTier.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.ChanceOfGettingHigherTier)
+            End With
+        Catch : panTroopRecruitment.numChanceOfGettingHigherTier.Enabled = False
+        End Try
+
+        Try
+            With panTroopRecruitment
+                ' Values below the control's Minimum are raised to Minimum instead of throwing. Values
+                ' above Maximum are not handled this way and still throw, which greys out the
+                ' control.
+                If Convert.ToDecimal(Tweaks.TroopRecruitment.LargeRecruitmentDivider) >= .numLargeRecruitmentDivider.Minimum Then
+                    .numLargeRecruitmentDivider.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.LargeRecruitmentDivider)
+                Else
+                    ' The control shows Minimum even though the stored divider is lower. Showing
+                    ' Minimum means the page no longer matches the stored number for this one field.
+                    .numLargeRecruitmentDivider.Value = .numLargeRecruitmentDivider.Minimum
+                End If
+            End With
+        Catch : panTroopRecruitment.numLargeRecruitmentDivider.Enabled = False
+        End Try
+
+
+        Try
+            With panTroopRecruitment
+                .numLargeRecruitmentAdd.Value = Convert.ToDecimal(Tweaks.TroopRecruitment.LargeRecruitmentAdd)
+            End With
+        Catch : panTroopRecruitment.numLargeRecruitmentAdd.Enabled = False
+        End Try
 
         With panTroopRecruitment
             ' This call comes after every recruitment assignment above, so it runs only once all
-            ' of them have been applied. If one of those assignments throws, the method has
-            ' already left and this line is never reached.
+            ' of them have been tried. A greyed-out recruitment control still holds its earlier
+            ' Value when it runs.
             .UpdateLabelsBottom()
         End With
 
@@ -592,7 +646,7 @@ Partial Public Class frmMain
         End If
 
         ' The party count per bandit type is read with a Try. A failure here disables only that
-        ' control, unlike the bandit min/max reads near the top of the method.
+        ' control, as with the bandit min/max reads near the top of the method.
         Try
             With panPartySizeBandits
                 .numDesertBanditsParties.Value = Convert.ToDecimal(Tweaks.BanditPartySizes.DesertBanditsParties)
@@ -643,9 +697,8 @@ Partial Public Class frmMain
         End Try
 
 
-        ' Desert and tundra sizes are read with a Try, unlike the other bandit sizes, which have
-        ' none. An unreadable desert or tundra size greys out its own control and does not stop
-        ' the method.
+        ' Desert and tundra sizes are read with a Try, like the other bandit sizes. An unreadable
+        ' desert or tundra size greys out its own control and does not stop the method.
         Try
             With panPartySizeBandits
                 .numDesertBanditsMin.Value = Convert.ToDecimal(Tweaks.BanditPartySizes.DesertBanditsMin)
