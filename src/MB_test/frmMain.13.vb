@@ -159,15 +159,17 @@ Partial Public Class frmMain
         Dim menusfile As StreamReader = File.OpenText(modulePath & "\menus.txt")
         Dim newMenusfile As StreamWriter
         newMenusfile = New StreamWriter(modulePath & "\menusTEMP.txt")
+        Try
 
         ' The first line is copied unchanged and never tested against the markers.
         currentLine = menusfile.ReadLine
         newMenusfile.WriteLine(currentLine)
 
-        ' At end of file ReadLine returns Nothing. InStr on Nothing returns 0, so no branch
-        ' matches, but WriteLine(Nothing) still writes one empty line before the loop exits.
+        ' At end of file ReadLine returns Nothing, and the loop exits before anything more is
+        ' written.
         While Not currentLine Is Nothing
             currentLine = menusfile.ReadLine
+            If currentLine Is Nothing Then Exit While
             ' Each marker ends in a space so it does not match a longer name with the same prefix,
             ' such as "menu_town " against "menu_town_tournament_won ". Only the first matching
             ' branch runs for a line.
@@ -267,8 +269,10 @@ Partial Public Class frmMain
                         Dim Length As Integer
                         insertPosition = currentLine.IndexOf("Door_to_the_village_center. ")
                         ' The insert point is just past the marker, including its trailing space:
-                        ' a marker at index 40 gives position 68.
+                        ' a marker at index 40 gives position 68. Without the marker it goes at
+                        ' the end of the line, so the raised count still matches the entries.
                         Length = insertPosition + Len("Door_to_the_village_center. ")
+                        If insertPosition < 0 Then Length = currentLine.Length
                         currentLine = currentLine.Insert(Length, Tweaks.QuestRepeatTimersVillage.AddMeetToMenuText)
                         Tweaks.QuestRepeatTimersVillage.AddMeetToMenuAdded = True
                     ElseIf Not panQuestsVillage.chkAddMeetToMenu.Checked And Tweaks.QuestRepeatTimersVillage.AddMeetToMenuAdded Then
@@ -400,9 +404,11 @@ Partial Public Class frmMain
             End If
             newMenusfile.WriteLine(currentLine)
         End While
+        Finally
         menusfile.Close()
         ' The writer must be closed for buffered output to reach menusTEMP.txt.
         newMenusfile.Close()
+        End Try
     End Sub
 
 #End Region

@@ -24,15 +24,15 @@ Partial Public Class frmMain
         ' This StreamWriter replaces any existing conversationTEMP.txt and writes UTF-8.
         ' conversation.txt itself is only read here.
         writerCONVERSATION = New StreamWriter(modulePath + "\conversationTEMP.txt")
+        Try
         textLINE = fileCONVERSATION.ReadLine
         writerCONVERSATION.WriteLine(textLINE) 'skip past start_of_frame
 
         Do Until textLINE Is Nothing
             ' ReadLine returns Nothing at end of file. That Nothing still goes through the chain,
-            ' but InStr gives 0 for Nothing, so no branch matches. It is then written as an empty
-            ' line before the Do Until test stops the loop, so the output ends with one extra
-            ' empty line. For an empty input file, copying the first line writes one empty line
-            ' and the loop body never runs.
+            ' but InStr gives 0 for Nothing, so no branch matches, and it is not written before
+            ' the Do Until test stops the loop. For an empty input file, copying the first line
+            ' writes one empty line and the loop body never runs.
             textLINE = fileCONVERSATION.ReadLine
 
             ' Every key ends with a space so that a key cannot match a longer key that starts the
@@ -185,7 +185,7 @@ Partial Public Class frmMain
                     ' Removal reads the next line over the matched one, so the matched line is
                     ' never written. The line read in its place is written without being tested
                     ' against any key. If the removed line was the last one, the Nothing read here
-                    ' is written as an empty line and the loop ends.
+                    ' is not written and the loop ends.
                     textLINE = fileCONVERSATION.ReadLine
                     Tweaks.Prisoners.TavernKeepersBuyPrisoners = False
                 End If
@@ -635,13 +635,15 @@ Partial Public Class frmMain
 
             ' Every line, changed or not, is written here. A branch that inserts a line has
             ' already written its anchor before reaching this point.
-            writerCONVERSATION.WriteLine(textLINE)
+            If textLINE IsNot Nothing Then writerCONVERSATION.WriteLine(textLINE)
         Loop
 
+        Finally
         fileCONVERSATION.Close()
         ' Closing the writer flushes its buffer; until then conversationTEMP.txt may be
         ' incomplete.
         writerCONVERSATION.Close()
+        End Try
 
     End Sub
 

@@ -13,6 +13,7 @@ Partial Public Class frmMain
         Dim aLine As String
         Dim sr As StreamReader = File.OpenText(modulePath & "\party_templates.txt")
         Dim popSR As New StreamWriter(modulePath & "\party_templatesTEMP.txt")
+        Try
 
         ' The first line is copied as-is and never checked for party ids.
         aLine = sr.ReadLine
@@ -121,14 +122,16 @@ Partial Public Class frmMain
 
             ' Every line is written, whether or not it was changed, so the copy keeps the original
             ' line order.
-            popSR.WriteLine(aLine)
+            If aLine IsNot Nothing Then popSR.WriteLine(aLine)
 
         Loop
 
+        Finally
         sr.Close()
         ' Closing the writer flushes any buffered text, so the temp file may be incomplete until
         ' this runs.
         popSR.Close()
+        End Try
 
     End Sub
 

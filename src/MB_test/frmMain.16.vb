@@ -15,6 +15,7 @@ Partial Public Class frmMain
         ' StreamWriter replaces any existing scriptsTEMP.txt. scripts.txt itself is only read.
         ' Both streams use UTF-8.
         Dim FileOutMSW As New StreamWriter(modulePath & "\scriptsTEMP.txt")
+        Try
         Dim LineIndex As Integer
 
         ' The first line is copied before the loop and is never tested against the keys. On an
@@ -25,7 +26,7 @@ Partial Public Class frmMain
 
         ' The test sees the line read on the previous pass. After the last real line, the body
         ' runs once more with Nothing: InStr gives 0 for Nothing, no branch matches, and
-        ' WriteLine(Nothing) writes an empty line before the loop exits.
+        ' nothing is written before the loop exits.
         Do While Not LineText Is Nothing
             LineText = FileInMSW.ReadLine
 
@@ -525,12 +526,14 @@ Partial Public Class frmMain
 
             ' Every line is written exactly once here, edited or not, including the line returned
             ' by SkipLinesWrite.
-            FileOutMSW.WriteLine(LineText)
+            If LineText IsNot Nothing Then FileOutMSW.WriteLine(LineText)
         Loop
+        Finally
         ' The streams are closed only here. The temporary file is not complete on disk until the
         ' writer is closed.
         FileInMSW.Close()
         FileOutMSW.Close()
+        End Try
     End Sub
 
 End Class

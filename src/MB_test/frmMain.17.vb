@@ -22,6 +22,7 @@ Partial Public Class frmMain
         ' File.OpenText throws if the source file is missing. New StreamWriter creates the TEMP
         ' file, or overwrites one left from an earlier run.
         Dim swSimpleTriggersTemp As New StreamWriter(pathTemp)
+        Try
 
         Dim strSimpleTriggers As String
 
@@ -35,7 +36,7 @@ Partial Public Class frmMain
         'Include the Tweak section of the call in the If...Then statement as well
         swSimpleTriggersTemp.WriteLine(strSimpleTriggers)
         ' On the last pass ReadLine gives Nothing. InStr returns 0 for Nothing, so no branch
-        ' changes it, and WriteLine writes it as an empty line before the loop ends.
+        ' changes it, and it is not written before the loop ends.
         Do Until strSimpleTriggers Is Nothing
 
             strSimpleTriggers = srSimpleTriggers.ReadLine
@@ -243,14 +244,16 @@ Partial Public Class frmMain
             End If
 
             ' Every line is written whether or not it changed, so the TEMP file keeps the source's
-            ' line order and count, plus the final empty line.
-            swSimpleTriggersTemp.WriteLine(strSimpleTriggers)
+            ' line order and count.
+            If strSimpleTriggers IsNot Nothing Then swSimpleTriggersTemp.WriteLine(strSimpleTriggers)
         Loop
 
+        Finally
         ' Closing the writer flushes its buffer, so the TEMP file is complete only after this
         ' call.
         srSimpleTriggers.Close()
         swSimpleTriggersTemp.Close()
+        End Try
 
     End Sub
 
@@ -265,6 +268,7 @@ Partial Public Class frmMain
 
         Dim srTroop As StreamReader = File.OpenText(path)
         Dim swTroopTemp As New StreamWriter(pathTemp)
+        Try
 
         Dim strTroop As String
 
@@ -323,11 +327,13 @@ Partial Public Class frmMain
                 End If
             End If
 
-            swTroopTemp.WriteLine(strTroop)
+            If strTroop IsNot Nothing Then swTroopTemp.WriteLine(strTroop)
         Loop
 
+        Finally
         srTroop.Close()
         swTroopTemp.Close()
+        End Try
 
     End Sub
 
@@ -342,6 +348,7 @@ Partial Public Class frmMain
 
         Dim srFactions As StreamReader = File.OpenText(path)
         Dim swFactionsTemp As New StreamWriter(pathTemp)
+        Try
 
         Dim strFaction As String
 
@@ -437,11 +444,13 @@ Partial Public Class frmMain
                 End If
             End If
 
-            swFactionsTemp.WriteLine(strFaction)
+            If strFaction IsNot Nothing Then swFactionsTemp.WriteLine(strFaction)
         Loop
 
+        Finally
         srFactions.Close()
         swFactionsTemp.Close()
+        End Try
 
     End Sub
 

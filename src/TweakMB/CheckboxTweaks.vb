@@ -230,9 +230,10 @@ Public Class CheckboxTweaksWriter
                             ' with the box still checked does not add the text twice.
                             lineText = RemoveAddMeetToMenuTweak(lineText, idToFind)
                             ' The new text goes straight after the end of insertPositionID, not in
-                            ' place of it.
+                            ' place of it, or at the end of the line when that is missing.
                             Dim pos As Integer = lineText.IndexOf(insertPositionID)
                             Dim position As Integer = pos + Len(insertPositionID)
+                            If pos < 0 Then position = Len(lineText)
                             lineText = lineText.Insert(position, textToInsert)
                             _writer.AddMeetToMenuLineToModuleText(currentTweak, lineText)
                         Else
@@ -249,6 +250,7 @@ Public Class CheckboxTweaksWriter
                         If ctrl.Checked Then
                             Dim pos As Integer = lineText.IndexOf(insertPositionID)
                             Dim position As Integer = pos + Len(insertPositionID)
+                            If pos < 0 Then position = Len(lineText)
                             lineText = lineText.Insert(position, textToInsert)
                             _writer.AddMeetToMenuLineToModuleText(currentTweak, lineText)
                             _writer.AddValueToModuleText(currentTweak, CStr(CDbl(currentTweak.OriginalValue) + 1))
