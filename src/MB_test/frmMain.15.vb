@@ -110,11 +110,11 @@ Partial Public Class frmMain
             ElseIf InStr(aLine, "pt_desert_bandits ") > 0 Then ' Desert Bandits Troops
 
                 If panPartySizeBandits.numDesertBanditsMin.Enabled = True Then
-                    aLine = UpdateFields(aLine, Tweaks.BanditPartySizes.TundraBanditsMinField,
+                    aLine = UpdateFields(aLine, Tweaks.BanditPartySizes.DesertBanditsMinField,
                                          Format(panPartySizeBandits.numDesertBanditsMin.Value, "0"))
                 End If
                 If panPartySizeBandits.numDesertBanditsMax.Enabled = True Then
-                    aLine = UpdateFields(aLine, Tweaks.BanditPartySizes.TundraBanditsMaxField,
+                    aLine = UpdateFields(aLine, Tweaks.BanditPartySizes.DesertBanditsMaxField,
                                          Format(panPartySizeBandits.numDesertBanditsMax.Value, "0"))
                 End If
 
