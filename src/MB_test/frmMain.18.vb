@@ -13,6 +13,7 @@ Partial Public Class frmMain
         ' The StreamWriter overwrites any TEMP file left from an earlier run.
         Dim sr As System.IO.StreamReader = System.IO.File.OpenText(modulePath & "\item_kinds1.txt")
         Dim sw As New System.IO.StreamWriter(modulePath & "\item_kinds1TEMP.txt")
+        Try
         Dim line As String
         ' The first line is copied before the loop and is never checked for tweaks.
         line = sr.ReadLine
@@ -156,10 +157,12 @@ Partial Public Class frmMain
                     line = UpdateFields(line, Tweaks.Ammo.CartridgesField, Format(panAmmo.numCartridges.Value, "0"))
                 End If
             End If
-            sw.WriteLine(line)
+            If Not line Is Nothing Then sw.WriteLine(line)
         Loop
+        Finally
         sr.Close()
         sw.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Same copy as CreateITEM_KINDS, but ids and values come from the two grids. Column 1 holds
@@ -169,6 +172,7 @@ Partial Public Class frmMain
 
         Dim sr As System.IO.StreamReader = System.IO.File.OpenText(modulePath & "\item_kinds1.txt")
         Dim sw As New System.IO.StreamWriter(modulePath & "\item_kinds1TEMP.txt")
+        Try
         Dim line As String
         Dim fieldnum As Integer
         Dim ammoTypeN As String
@@ -211,10 +215,12 @@ Partial Public Class frmMain
                 End If
 
             End If
-            sw.WriteLine(line)
+            If line IsNot Nothing Then sw.WriteLine(line)
         Loop
+        Finally
         sr.Close()
         sw.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -225,6 +231,7 @@ Partial Public Class frmMain
 
         Dim sr As System.IO.StreamReader = System.IO.File.OpenText(modulePath & "\presentations.txt")
         Dim sw As New System.IO.StreamWriter(modulePath & "\presentationsTEMP.txt")
+        Try
         Dim line As String
         line = sr.ReadLine
         sw.WriteLine(line)
@@ -268,10 +275,12 @@ Partial Public Class frmMain
                     line = UpdateFields(line, Tweaks.FactionColors.PlayerKingdomColor_PresentationsField, Format(Format(panFactionColors.ConvertColorToInt(panFactionColors.lblCurrentColorPlayerKingdomBox.BackColor), "0"), ""))
                 End If
             End If
-            sw.WriteLine(line)
+            If line IsNot Nothing Then sw.WriteLine(line)
         Loop
+        Finally
         sr.Close()
         sw.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -282,6 +291,7 @@ Partial Public Class frmMain
 
         Dim sr As System.IO.StreamReader = System.IO.File.OpenText(modulePath & "\scenes.txt")
         Dim sw As New System.IO.StreamWriter(modulePath & "\scenesTEMP.txt")
+        Try
         Dim line As String
         Dim newval, newNum As String
 
@@ -363,11 +373,13 @@ Partial Public Class frmMain
                 End If
             End If
 
-            sw.WriteLine(line)
+            If line IsNot Nothing Then sw.WriteLine(line)
         Loop
 
+        Finally
         sr.Close()
         sw.Close()
+        End Try
     End Sub
 
 End Class
