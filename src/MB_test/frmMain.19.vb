@@ -11,10 +11,11 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub CreateTRIGGERS()
         Dim sIn As System.IO.StreamReader
-        Dim sOut As System.IO.StreamWriter
+        Dim sOut As System.IO.StreamWriter = Nothing
         Dim sLine As String
 
         sIn = System.IO.File.OpenText(modulePath & "\triggers.txt")
+        Try
 
         sOut = New System.IO.StreamWriter(modulePath & "\triggersTEMP.txt")
 
@@ -62,8 +63,10 @@ Partial Public Class frmMain
 
         Loop
 
-        sIn.Close()
-        sOut.Close()
+        Finally
+            If sOut IsNot Nothing Then sOut.Close()
+            sIn.Close()
+        End Try
 
     End Sub
 
@@ -74,10 +77,11 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub CreateSKILLS()
         Dim sIn As System.IO.StreamReader
-        Dim sOut As System.IO.StreamWriter
+        Dim sOut As System.IO.StreamWriter = Nothing
         Dim sLine As String
 
         sIn = System.IO.File.OpenText(modulePath & "\skills.txt")
+        Try
 
         sOut = New System.IO.StreamWriter(modulePath & "\skillsTEMP.txt")
 
@@ -109,8 +113,8 @@ Partial Public Class frmMain
                 If panSkills.numPowerDraw.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.PowerDrawField, Format(panSkills.numPowerDraw.Value, "0"))
                 If panSkills.cboPowerDraw.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.PowerDrawBaseStatField, ConvertSkillTextToNum(panSkills.cboPowerDraw.Text, False))
             ElseIf InStr(sLine, "skl_weapon_master ") > 0 Then
-                If panSkills.numWeaponMaster.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.WoundTreatmentField, Format(panSkills.numWeaponMaster.Value, "0"))
-                If panSkills.cboWeaponMaster.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.WoundTreatmentBaseStatField, ConvertSkillTextToNum(panSkills.cboWeaponMaster.Text, False))
+                If panSkills.numWeaponMaster.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.WeaponMasterField, Format(panSkills.numWeaponMaster.Value, "0"))
+                If panSkills.cboWeaponMaster.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.WeaponMasterBaseStatField, ConvertSkillTextToNum(panSkills.cboWeaponMaster.Text, False))
             ElseIf InStr(sLine, "skl_shield ") > 0 Then
                 If panSkills.numShield.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.ShieldField, Format(panSkills.numShield.Value, "0"))
                 If panSkills.cboShield.Enabled Then sLine = UpdateFields(sLine, Tweaks.Skills.ShieldBaseStatField, ConvertSkillTextToNum(panSkills.cboShield.Text, False))
@@ -176,10 +180,12 @@ Partial Public Class frmMain
 
         Loop
 
-        ' The output is closed only after the last line is written, so skillsTEMP.txt is complete
+        ' Both files are closed in every case, but skillsTEMP.txt is complete
         ' only once this method returns without error.
-        sIn.Close()
-        sOut.Close()
+        Finally
+            If sOut IsNot Nothing Then sOut.Close()
+            sIn.Close()
+        End Try
 
     End Sub
 
