@@ -13,6 +13,7 @@ Partial Public Class frmMain
         Dim line As String
         Dim fileTemplate As StreamReader = File.OpenText(modulePath & "\mission_templates.txt")
         Dim fileInput As StreamWriter = New StreamWriter(modulePath & "\mission_templatesTEMP.txt")
+        Try
         ' The first line is copied before the loop, which reads before it tests, so the header
         ' line is never checked for a template marker.
         line = fileTemplate.ReadLine
@@ -150,11 +151,13 @@ Partial Public Class frmMain
             End If
             ' Lines not written by SkipLinesWrite go out here, along with the last line each block
             ' stopped on, edits included.
-            fileInput.WriteLine(line)
+            If line IsNot Nothing Then fileInput.WriteLine(line)
         End While
+        Finally
         fileTemplate.Close()
         ' The output is not complete until the writer is closed.
         fileInput.Close()
+        End Try
     End Sub
 
 End Class
