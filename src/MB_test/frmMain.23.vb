@@ -191,8 +191,8 @@ Partial Public Class frmMain
             .SeaRaidersBanditsMax = "0"
             .TundraBanditsMin = "0"
             .TundraBanditsMax = "0"
-            .TundraBanditsMin = "0"
-            .TundraBanditsMax = "0"
+            .DesertBanditsMin = "0"
+            .DesertBanditsMax = "0"
 
             ' Party counts and SpawnTime are separate from the size ranges above, so they are
             ' cleared on their own.
