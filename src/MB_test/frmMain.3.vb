@@ -83,7 +83,7 @@ Partial Public Class frmMain
         ta = IIf(CaseSensitive, vbBinaryCompare, vbTextCompare)
         i = 1
         count = 0
-        Do While i < tot And count < findCount
+        Do While i <= tot And count < findCount
             c = Mid(Cpy, i, n)
             If (StrComp(c, Chars, ta) = 0) Then
                 count += 1
@@ -131,7 +131,7 @@ Partial Public Class frmMain
                 Do While Mid(myText, index3, 1) = " "
                     index3 += 1
                 Loop
-                Do Until Mid(myText, index3, 1) = " "
+                Do Until (Mid(myText, index3, 1) = " " Or index3 > Len(myText))
                     myText = myText.Remove(index3 - 1, 1)
                 Loop
                 myText = myText.Insert(index3 - 1, newValue)
@@ -249,6 +249,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub GetMENUValues()
         Dim menuReader As StreamReader = File.OpenText(modulePath & "\menus.txt")
+        Try
         Dim linedata As String
         Dim ln As Integer
         Dim eName As Integer
@@ -482,7 +483,9 @@ Partial Public Class frmMain
                 End If
             End If
         Loop
+        Finally
         menuReader.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -491,6 +494,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub GetTROOPSValues()
         Dim troopReader As StreamReader = File.OpenText(modulePath & "\troops.txt")
+        Try
         Dim linedata As String
         Dim ln As Integer
         Dim eName As Integer
@@ -513,7 +517,9 @@ Partial Public Class frmMain
                 End If
             End If
         Loop
+        Finally
         troopReader.Close()
+        End Try
     End Sub
 
 #End Region
