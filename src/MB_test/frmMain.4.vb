@@ -20,6 +20,7 @@ Partial Public Class frmMain
 
         ' This first line is never examined, because the loop reads again before its first test.
         ' At end of file str is Nothing, InStr returns 0, no branch runs and the loop exits.
+        Try
         str = sFile.ReadLine
         While Not str Is Nothing
             str = sFile.ReadLine
@@ -133,7 +134,9 @@ Partial Public Class frmMain
                 End If
             End If
         End While
+        Finally
         sFile.Close()
+        End Try
     End Sub
 #End Region
 #End Region
