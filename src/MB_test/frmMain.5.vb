@@ -18,6 +18,7 @@ Partial Public Class frmMain
         ' File.OpenText reads the file as UTF-8 and throws if the file or folder is missing. No
         ' line is read in that case.
         f2 = IO.File.OpenText(modulePath & "\conversation.txt")
+        Try
         ' This first read is never tested against the entries below, so the file's first line is
         ' always skipped. Matching starts with the second line, because the loop body reads again
         ' before it tests anything.
@@ -1127,9 +1128,11 @@ Partial Public Class frmMain
 
         Loop 'line Is Nothing
 
-        ' This is reached only after the loop ends on Nothing. Any exception thrown while a line
-        ' is parsed leaves the method before this point.
+        Finally
+        ' This runs when the loop ends on Nothing, and also when an exception thrown while a
+        ' line is parsed leaves the method.
         f2.Close()
+        End Try
 
     End Sub
 
