@@ -16,6 +16,7 @@ Partial Public Class frmMain
         ' File.OpenText throws if scripts.txt is missing under modulePath, before any control or
         ' Tweaks value is touched. The text is decoded as UTF-8.
         Dim scripts As StreamReader = File.OpenText(modulePath & "\scripts.txt")
+        Try
         Dim thisLine As String
         Dim scriptNumber As Integer
         Dim scriptCode As Integer
@@ -688,7 +689,9 @@ Partial Public Class frmMain
                 End If
             End If
         Loop
-        scripts.Close()
+        Finally
+            scripts.Close()
+        End Try
     End Sub
 
 #End Region
