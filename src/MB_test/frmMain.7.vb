@@ -11,6 +11,7 @@ Partial Public Class frmMain
 
         'open file simple_triggers.txt
         Dim sr As System.IO.StreamReader = System.IO.File.OpenText(modulePath & "\simple_triggers.txt")
+        Try
         Dim fileLine As String
         Dim lineId As Integer
         Dim EFCid As Integer
@@ -30,7 +31,7 @@ Partial Public Class frmMain
                 ' The field at position maxFields must equal the expected id before any value is
                 ' taken. If it differs, the controls keep whatever Enabled state they already had
                 ' and the Tweaks values are left unchanged. If Convert.ToInt32 cannot convert the
-                ' field, it throws, and the method leaves before sr.Close.
+                ' field, it throws, and sr is closed as the method leaves.
                 lineId = Convert.ToInt32(DefineFields(fileLine, maxFields))
                 EFCid = EFCs.SimpleTriggers.Eating
                 If (lineId = EFCid) Then
@@ -222,8 +223,10 @@ Partial Public Class frmMain
 
         Loop
 
-        ' This is reached only when the whole file is read without an exception.
+        Finally
+        ' This runs whether the whole file is read or an exception is thrown.
         sr.Close()
+        End Try
 
     End Sub
 
@@ -236,6 +239,7 @@ Partial Public Class frmMain
 
         'open file factions.txt
         Dim sr As System.IO.StreamReader = System.IO.File.OpenText(modulePath & "\factions.txt")
+        Try
         Dim fileLine As String
         Dim lineId As Integer
         Dim EFCid As Integer
@@ -412,8 +416,10 @@ Partial Public Class frmMain
 
         Loop
 
-        ' This is reached only when the whole file is read without an exception.
+        Finally
+        ' This runs whether the whole file is read or an exception is thrown.
         sr.Close()
+        End Try
 
     End Sub
 
