@@ -11,7 +11,7 @@ Partial Public Class frmMain
 
         ' modulePath is joined with a backslash, so it is expected without a trailing one. It must
         ' be set before this runs.
-        Dim kindsFile As StreamReader = File.OpenText(modulePath & "\item_kinds1.txt")
+        Using kindsFile As StreamReader = File.OpenText(modulePath & "\item_kinds1.txt")
         ' The first line is read and thrown away, so it is never tested against the item keys.
         aLine = kindsFile.ReadLine
         Do While (aLine IsNot Nothing)
@@ -286,12 +286,14 @@ Partial Public Class frmMain
                 If FieldCount = mytype Then
                     panAmmo.numCartridges.Enabled = True
                     Tweaks.Ammo.Cartridges = DefineFields(aLine, Tweaks.Ammo.CartridgesField)
+                Else
+                    panAmmo.numCartridges.Enabled = False
                 End If
             End If
 
 
         Loop
-        kindsFile.Close()
+        End Using
 
     End Sub
 
@@ -312,7 +314,7 @@ Partial Public Class frmMain
         SetupAmmoGrid()
         SetupReloadGrid()
 
-        Dim kindsFile As StreamReader = File.OpenText(modulePath & "\item_kinds1.txt")
+        Using kindsFile As StreamReader = File.OpenText(modulePath & "\item_kinds1.txt")
         aLine = kindsFile.ReadLine
         Do While (aLine IsNot Nothing)
             aLine = kindsFile.ReadLine
@@ -355,7 +357,7 @@ Partial Public Class frmMain
             End If
 5:
         Loop
-        kindsFile.Close()
+        End Using
 
         ' doGridValidation reads False for the whole of binding, resizing and sorting, and is set
         ' back to True afterwards.
