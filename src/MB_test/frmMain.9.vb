@@ -12,6 +12,7 @@ Partial Public Class frmMain
     Public Sub GetPRESENTATIONSValues()
         ' presentations ################################################
         Dim s As StreamReader = File.OpenText(modulePath & "\presentations.txt")
+        Try
         Dim sLine As String
         Dim iPRESENTATION As Integer
         ' This first line is never tested, because the loop reads the next line before every
@@ -58,7 +59,9 @@ Partial Public Class frmMain
                 End If
             End If
         End While
+        Finally
         s.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -67,6 +70,7 @@ Partial Public Class frmMain
     Public Sub GetSCENESValues()
         ' scenes ################################################
         Dim s As StreamReader = File.OpenText(modulePath & "\scenes.txt")
+        Try
         Dim sLine As String
         Dim iSCENE As Integer
         sLine = s.ReadLine()
@@ -144,7 +148,9 @@ Partial Public Class frmMain
                 End If
             End If
         End While
+        Finally
         s.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Reads triggers.txt. The search text comes from LineIDs.Triggers rather than literals, so the
@@ -153,6 +159,7 @@ Partial Public Class frmMain
     Public Sub GetTRIGGERSValues()
         ' triggers #####################################################
         Dim s As StreamReader = File.OpenText(modulePath & "\triggers.txt")
+        Try
         Dim sLine As String
         Dim iTRIGGER As Integer
         sLine = s.ReadLine()
@@ -220,7 +227,9 @@ Partial Public Class frmMain
                 End If
             End If
         End While
+        Finally
         s.Close()
+        End Try
     End Sub
 #End Region
 End Class
