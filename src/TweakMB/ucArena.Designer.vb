@@ -473,7 +473,7 @@ Partial Class ucArena
         '
         Me.numXPGained.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.numXPGained.Location = New System.Drawing.Point(290, 136)
-        Me.numXPGained.Maximum = New Decimal(New Integer() {9999999, 0, 0, 0})
+        Me.numXPGained.Maximum = New Decimal(New Integer() {29999, 0, 0, 0})
         Me.numXPGained.Name = "numXPGained"
         Me.numXPGained.Size = New System.Drawing.Size(63, 23)
         Me.numXPGained.TabIndex = 3
