@@ -226,7 +226,7 @@ Public Class CalculationTweaksWriter
             If multiplier.OriginalValue <> "" Then
                 Dim newDays As String = _writer.GetNewValue(multiplier)
                 If newDays <> "" Then
-                    If newDays <> multiplier.OriginalValueControl Then
+                    If newDays <> multiplier.OriginalValueControl AndAlso CDbl(newDays) <> 0 Then
                         ' Same 100-over-value form as on load, so 25 is stored as 4. CInt rounds
                         ' values that do not divide 100 evenly, so 33 gives 3.
                         Dim fraction As Integer = CInt(100 / CDbl(newDays))
