@@ -280,6 +280,7 @@ Public Class CheckboxTweaksWriter
             End If
         Next
         ' lm is the last index removed, so the next menu entry and everything after it survive.
+        lm = UBound(larr)
         For i As Integer = ln + 1 To UBound(larr)
             If InStr(larr(i), "mno_") > 0 Then
                 lm = i - 1
