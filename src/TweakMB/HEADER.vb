@@ -65,8 +65,8 @@ Partial Public Structure _ProsperityVillage
                 Case "WARBAND:  Native 1.134" : Return 147 'Native 1.134
                 Case "WARBAND:  1257 AD 0.95pre10" : Return 147 '1257 AD 0.95pre10
                 Case "WARBAND:  Brytenwalda 1.332" : Return 147 'Brytenwalda 1.332
-                Case "WARBAND:  Brytenwalda 1.335" : Return 147 'Brytenwalda 1.335
-                Case "WARBAND:  Brytenwalda 1.36" : Return 147 'Brytenwalda 1.36
+                Case "WARBAND:  Brytenwalda 1.335" : Return 126 'Brytenwalda 1.335
+                Case "WARBAND:  Brytenwalda 1.36" : Return 126 'Brytenwalda 1.36
                 Case "WARBAND:  Custom Commander 1.326" : Return 147 'Custom Commander 1.326
                 Case "WARBAND:  Diplomacy 3.3.2" : Return 147 'Diplomacy 3.3.2
                 Case "WARBAND:  Floris Mod Pack 2.30" : Return 147 'Floris Mod Pack 2.30
