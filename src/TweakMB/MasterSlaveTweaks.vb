@@ -318,9 +318,9 @@ Public Class MasterSlaveTweaks
                 ' The master value must be integer text, or CLng throws and the exception goes to
                 ' the caller.
                 myColor = frmMain.panFactionColors.ConvertIntToColor(CLng(masterTweak.OriginalValue))
-                ' An empty colour name means there is no usable colour, so the label is greyed out
+                ' An empty colour means there is no usable colour, so the label is greyed out
                 ' and marked as disabled.
-                If (myColor.Name <> "") Then
+                If (Not myColor.IsEmpty) Then
                     frmMain.panFactionColors.lblPlayerFactionColor.Enabled = True
                     frmMain.panFactionColors.lblPlayerFactionColor.BackColor = myColor
                     frmMain.panFactionColors.lblPlayerFactionColorText.ForeColor = myColor
