@@ -59,7 +59,7 @@ Public Class TweakImporter
         ' the file.
         startLine = FindTextIndex("STANDARD TWEAK VALUES")
 
-        If startLine >= 0 Then
+        If startLine >= 0 AndAlso startLine < UBound(importText) Then
             curLine = startLine + 1
 
             Do
@@ -146,7 +146,7 @@ Public Class TweakImporter
 
         startLine = FindTextIndex(headerText)
 
-        If startLine >= 0 Then
+        If startLine >= 0 AndAlso startLine < UBound(importText) Then
             curLine = startLine + 1
 
             Do
@@ -192,7 +192,7 @@ Public Class TweakImporter
         Dim updateRow As DataGridViewRow
         startLine = FindTextIndex(headerText)
 
-        If startLine >= 0 Then
+        If startLine >= 0 AndAlso startLine < UBound(importText) Then
             curLine = startLine + 1
 
             Do
