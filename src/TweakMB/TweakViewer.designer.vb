@@ -10,6 +10,7 @@ Partial Class TweakViewer
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then tweakFont.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -5,6 +5,7 @@ Namespace TweakMB
 Public Class TweakViewer
     Private Const DISABLED_TEXT As String = "<disabled>"
     Private Const ERROR_TEXT As String = "<error>"
+    Private tweakFont As New Font("Courier New", 18, FontStyle.Bold, GraphicsUnit.Point)
 
     Private Sub lstTweaks_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTweaks.SelectedIndexChanged
         Dim selectedTweak As SingleTweak
@@ -31,6 +32,7 @@ Public Class TweakViewer
 
                     SetModuleCode(selectedTweak)
                 Else
+                    lblLinesToSkip.Text = DISABLED_TEXT
                     txtTweakID.Text = DISABLED_TEXT
                     txtModuleFile.Text = DISABLED_TEXT
                     txtLineNumber.Text = DISABLED_TEXT
@@ -39,6 +41,7 @@ Public Class TweakViewer
                     txtModuleCode.Text = DISABLED_TEXT
                 End If
             Else
+                lblLinesToSkip.Text = DISABLED_TEXT
                 txtTweakID.Text = DISABLED_TEXT
                 txtModuleFile.Text = DISABLED_TEXT
                 txtLineNumber.Text = DISABLED_TEXT
@@ -61,7 +64,6 @@ Public Class TweakViewer
         Dim minIndex As Integer
         Dim tweakFieldIndex As Integer
         Dim colourStartPos As Integer = -1, colourLength As Integer = -1
-        Dim tweakFont As Font
         Dim tweakColor As Color
         Dim tweakLine As String
         Dim lineFields() As String
@@ -98,7 +100,6 @@ Public Class TweakViewer
         ' The text is set before selecting, because assigning Text drops any earlier colouring.
         txtModuleCode.Text = moduleCode
 
-        tweakFont = New Font("Courier New", 18, FontStyle.Bold, GraphicsUnit.Point)
         tweakColor = Color.Red
         txtModuleCode.Select(colourStartPos, colourLength)
         txtModuleCode.SelectionFont = tweakFont
