@@ -310,7 +310,7 @@ Partial Public Class frmMain
         lCount = 0
         ' Stops once the findCount-th match is seen, which leaves lStart one past that match's
         ' start.
-        While lStart < lTemp And lCount < findCount     'stop counting once target is reached
+        While lStart <= lTemp And lCount < findCount     'stop counting once target is reached
             s = Mid(OrigString, lStart, lLenChars)
             If StrComp(s, Chars, bCompMode) = 0 Then        'each time a found the counter is increased
                 lCount = lCount + 1
@@ -367,7 +367,7 @@ Partial Public Class frmMain
                     currentChar = currentChar + 1
                 End While
 
-                While Mid(myText, currentChar, 1) <> " "
+                While Not (Mid(myText, currentChar, 1) = " " Or currentChar > Len(myText))
                     myText = myText.Remove(currentChar - 1, 1)
                 End While
 
