@@ -19,6 +19,7 @@ Partial Public Class frmMain
 
         ' File.OpenText throws if the file is missing, and then no editor is enabled.
         sr = File.OpenText(modulePath & "\simple_triggers.txt")
+        Try
         setitins = sr.ReadLine
 
         While Not setitins Is Nothing
@@ -191,8 +192,10 @@ Partial Public Class frmMain
                 End If
             End If
         End While
-        ' Close is reached only when the loop ends without an exception.
+        Finally
+        ' Close is reached whether or not the loop ends with an exception.
         sr.Close()
+        End Try
     End Sub
 #End Region
 
