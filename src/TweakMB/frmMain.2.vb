@@ -523,6 +523,7 @@ Partial Public Class frmMain
     End Sub
     Public Sub GetTROOPSValues()
         Dim sr As StreamReader = File.OpenText(modulePath & "\troops.txt")
+        Try
         Dim tempStr As String
         Dim curValue As Integer
 
@@ -558,7 +559,9 @@ Partial Public Class frmMain
 
 
         Loop
+        Finally
         sr.Close()
+        End Try
 
     End Sub
     Public Sub GetPARTY_TEMPLATESValues()

@@ -17,6 +17,7 @@ Partial Public Class frmMain
 
         'open item_kinds1.txt for reading
         item_kinds = File.OpenText(modulePath & "\item_kinds1.txt")
+        Try
 
         'reads through file
         currentLine = item_kinds.ReadLine
@@ -322,17 +323,19 @@ Partial Public Class frmMain
             ElseIf InStr(currentLine, "itm_cartridges ") > 0 Then
                 'check if parameter is actually a parameter (not a flag)
                 totalFieldCount = Convert.ToInt32(DefineFields(currentLine, maxFields))
-                ' This branch has no Else, so on a field count mismatch numCartridges keeps
-                ' whatever Enabled state it already had.
                 If totalFieldCount = EFCs.Item_Kinds.itm_cartridges Then
                     panAmmo.numCartridges.Enabled = True
                     Tweaks.Ammo.Cartridges = DefineFields(currentLine, Tweaks.Ammo.CartridgesField)
+                Else
+                    panAmmo.numCartridges.Enabled = False
                 End If
             End If
         End While
 
-        ' The reader is closed only after the loop ends normally.
+        Finally
+        ' The reader is closed whether or not the loop ends normally.
         item_kinds.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Rebuilds the ammo and reload tables from every item line in item_kinds1.txt. Each item is
@@ -348,6 +351,7 @@ Partial Public Class frmMain
         Dim item_props_dec As Long
         'open item_kinds1.txt for reading
         item_kinds = File.OpenText(modulePath & "\item_kinds1.txt")
+        Try
 
         'reads through file
         currentLine = item_kinds.ReadLine
@@ -395,7 +399,9 @@ Partial Public Class frmMain
             End If
         End While
 
-        item_kinds.Close()
+        Finally
+            item_kinds.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Converts a string of binary digits to its value, reading from the last character back. "101"
