@@ -5,9 +5,10 @@ Partial Public Class frmMain
     Inherits Form
 
     Public Sub GetPRESENTATIONSValues()
-        ' File.OpenText throws if the file is missing. Any exception before Close propagates
-        ' without closing the reader.
+        ' File.OpenText throws if the file is missing. Any later exception propagates after the
+        ' reader is closed.
         Dim tw As StreamReader = File.OpenText(modulePath & "\presentations.txt")
+        Try
         Dim tLine As String = tw.ReadLine()
         Dim EFCValue As Integer
 
@@ -52,10 +53,13 @@ Partial Public Class frmMain
             End If
         Loop
 
+        Finally
         tw.Close()
+        End Try
     End Sub
     Public Sub GetSCENESValues()
         Dim tw As StreamReader = File.OpenText(modulePath & "\scenes.txt")
+        Try
         Dim tLine As String = tw.ReadLine()
         Dim EFCValue As Integer
 
@@ -148,7 +152,9 @@ Partial Public Class frmMain
             End If
         Loop
 
+        Finally
         tw.Close()
+        End Try
     End Sub
     Public Sub GetTRIGGERSValues()
 
