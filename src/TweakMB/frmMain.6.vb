@@ -332,7 +332,7 @@ Partial Public Class frmMain
         Try
             ' A zero or unreadable Divider makes the division throw, which disables only this
             ' control.
-            DisplayTweakValue(panFiefIncome.numDivider, (100 / Convert.ToDecimal(Tweaks.FiefIncome.Divider)) * Tweaks.FiefIncome.Divider)
+            DisplayTweakValue(panFiefIncome.numDivider, (100 / Convert.ToDecimal(Tweaks.FiefIncome.Divider)) * Tweaks.FiefIncome.DividerForCalc)
         Catch ex As Exception
             panFiefIncome.numDivider.Enabled = False
         End Try
