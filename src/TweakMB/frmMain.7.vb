@@ -228,6 +228,7 @@ Partial Public Class frmMain
         ' Tweaked text goes to simple_triggersTEMP.txt, and any existing file of that name is
         ' overwritten. simple_triggers.txt itself is only read here.
         Dim newSimpleTriggersText As New IO.StreamWriter(modulePath & "\simple_triggersTEMP.txt")
+        Try
 
         'Read the first line of the text file
         simpleTriggersString = tempSimpleTriggersText.ReadLine
@@ -236,8 +237,8 @@ Partial Public Class frmMain
         newSimpleTriggersText.WriteLine(simpleTriggersString)
 
         ' An empty file gives Nothing on the first read, so the loop never runs. At the end of a
-        ' file ReadLine gives Nothing, which matches no trigger and is written as one empty line
-        ' before the loop stops.
+        ' file ReadLine gives Nothing, which matches no trigger and is not written before the
+        ' loop stops.
         Do Until simpleTriggersString Is Nothing
 
             'Instead of checking to tweak the portion of the file based on which line it is, check which trigger the file currently contains, and place the information there as necessary.
@@ -344,13 +345,15 @@ Partial Public Class frmMain
             End If
 
             'Save the changed line into the tweaked file.
-            newSimpleTriggersText.WriteLine(simpleTriggersString)
+            If simpleTriggersString IsNot Nothing Then newSimpleTriggersText.WriteLine(simpleTriggersString)
 
         Loop
 
+        Finally
         ' The writer buffers its output, so the TEMP file is complete only once it is closed.
         tempSimpleTriggersText.Close()
         newSimpleTriggersText.Close()
+        End Try
 
     End Sub
 
@@ -366,6 +369,7 @@ Partial Public Class frmMain
         'Begin creating a new string to hold the tweaked version of the troops string.
         Dim tempTroopText As IO.StreamReader = IO.File.OpenText(modulePath & "\troops.txt")
         Dim newTroopText As New IO.StreamWriter(modulePath & "\troopsTEMP.txt")
+        Try
 
         'Read the first line text file, as troops.txt begins with a commented-out section
         troopsString = tempTroopText.ReadLine
@@ -427,13 +431,15 @@ Partial Public Class frmMain
             End If
 
             'Save the changed line into the tweaked file.
-            newTroopText.WriteLine(troopsString)
+            If troopsString IsNot Nothing Then newTroopText.WriteLine(troopsString)
 
         Loop
 
+        Finally
         ' The writer buffers its output, so troopsTEMP.txt is complete only once it is closed.
         tempTroopText.Close()
         newTroopText.Close()
+        End Try
 
 
     End Sub

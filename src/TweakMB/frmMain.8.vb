@@ -28,6 +28,7 @@ Partial Public Class frmMain
         objReader = System.IO.File.OpenText(modulePath & "\item_kinds1.txt")
         ' An existing TEMP file is overwritten.
         objWriter = New System.IO.StreamWriter(modulePath & "\item_kinds1TEMP.txt")
+        Try
 
         'write out header
         LineIn = objReader.ReadLine
@@ -36,11 +37,12 @@ Partial Public Class frmMain
         ' one pass.
         objWriter.WriteLine(LineIn)
 
-        ' The condition is tested before each read, so the last pass runs with LineIn = Nothing.
-        ' InStr returns 0 for it, no branch matches, and WriteLine(Nothing) writes an empty line.
+        ' The condition is tested before each read, so the loop is left as soon as a read
+        ' returns Nothing at the end of the file.
         Do While LineIn IsNot Nothing
 
             LineIn = objReader.ReadLine
+            If LineIn Is Nothing Then Exit Do
 
             ' Each id is matched as a substring with a trailing space, so "itm_practice_arrows "
             ' does not also match "itm_practice_arrows_10_amount". Only the first matching branch
@@ -194,9 +196,11 @@ Partial Public Class frmMain
 
         Loop
 
+        Finally
         objReader.Close()
         ' Closing the writer flushes it, so the TEMP file holds all lines only after this call.
         objWriter.Close()
+        End Try
 
     End Sub
     Public Sub CreateITEM_KINDS_TEST()
@@ -218,6 +222,7 @@ Partial Public Class frmMain
 
         objReader = System.IO.File.OpenText(modulePath & "\presentations.txt")
         objWriter = New System.IO.StreamWriter(modulePath & "\presentationsTEMP.txt")
+        Try
 
         'write out header
         LineIn = objReader.ReadLine
@@ -225,6 +230,7 @@ Partial Public Class frmMain
 
         Do While LineIn IsNot Nothing
             LineIn = objReader.ReadLine
+            If LineIn Is Nothing Then Exit Do
 
             If InStr(LineIn, "prsnt_budget_report ") > 0 Then
 
@@ -270,9 +276,11 @@ Partial Public Class frmMain
 
         Loop
 
+        Finally
         objReader.Close()
         ' The TEMP file is complete only after the writer is closed.
         objWriter.Close()
+        End Try
 
     End Sub
 
@@ -292,6 +300,7 @@ Partial Public Class frmMain
 
         objReader = System.IO.File.OpenText(modulePath & "\scenes.txt")
         objWriter = New System.IO.StreamWriter(modulePath & "\scenesTEMP.txt")
+        Try
 
         'write out header
         LineIn = objReader.ReadLine
@@ -299,6 +308,7 @@ Partial Public Class frmMain
 
         Do While LineIn IsNot Nothing
             LineIn = objReader.ReadLine
+            If LineIn Is Nothing Then Exit Do
 
             ' The trailing space keeps "scn_random_scene_steppe " from matching the
             ' "scn_random_scene_steppe_forest" line. The same holds for plain, snow and desert.
@@ -401,9 +411,11 @@ Partial Public Class frmMain
 
         Loop
 
+        Finally
         objReader.Close()
         ' The TEMP file is complete only after the writer is closed.
         objWriter.Close()
+        End Try
 
     End Sub
 
