@@ -95,7 +95,7 @@ Public Class ucBattlesContinue
         Next
 
         If isModSupported = True Then
-            btnEnableBattleContinuation.Text = Replace("Enable Battle Continuation" & vbCrLf & "(mod name)", "mod name", modName)
+            btnEnableBattleContinuation.Text = Replace("Enable Battle Continuation" & vbCrLf & "(mod name)", "mod name", Replace(modName, "&", "&&"))
             btnEnableBattleContinuation.Enabled = True
         Else
             ' Disabled here, so the click handler never passes an empty file name.

@@ -208,7 +208,7 @@ Public Class ucSettings
                                 ModLoadInfo.lblModName.Text = "M&B:  " & frmMain.moduleName
                             End If
                         End If
-                        ModLoadInfo.lblTweakDBName.Text = frmMain.modType
+                        ModLoadInfo.lblTweakDBName.Text = Replace(frmMain.modType, "&", "&&")
                         ModLoadInfo.txtModNotes.Text = frmMain.Tweaks.ModNotes(frmMain.modType)
                         ' Moves the caret to the end of the notes.
                         ModLoadInfo.txtModNotes.Select(ModLoadInfo.txtModNotes.TextLength, 1)
@@ -222,7 +222,7 @@ Public Class ucSettings
                                 frmMain.lblCurrentModuleName.Text = "M&B:  " & frmMain.moduleName
                             End If
                         End If
-                        frmMain.lblCurrentTweakDBName.Text = frmMain.modType
+                        frmMain.lblCurrentTweakDBName.Text = Replace(frmMain.modType, "&", "&&")
                         Return True
                     Else
                         MsgBox("Load failed: The following files were not found within the selected module:" & vbNewLine & missingFilesList, MsgBoxStyle.Critical)
