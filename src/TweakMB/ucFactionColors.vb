@@ -38,7 +38,7 @@ Public Class ucFactionColors
     End Sub
 
     Public Function GetColorFromUser() As System.Drawing.Color
-        Dim colorDialog1 As New ColorDialog()
+        Using colorDialog1 As New ColorDialog()
         Dim colorresult As System.Windows.Forms.DialogResult
 
         colorresult = colorDialog1.ShowDialog()
@@ -48,6 +48,7 @@ Public Class ucFactionColors
             ' Cancelling returns Nothing, which callers test for to leave the colour unchanged.
             Return Nothing
         End If
+        End Using
     End Function
 
     Private Sub gridFactionColors_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridFactionColors.CellClick
