@@ -249,7 +249,7 @@ Public Class ucSettings
         If frmMain.warbandModule = True Then
             If wfasPath <> "" And FolderExists(wfasPath & "\Modules") Then
                 Return wfasPath & "\Modules"
-            ElseIf FolderExists(warbandPath2 & "\Modules") Then
+            ElseIf warbandPath2 <> "" AndAlso FolderExists(RemoveFileNameFromPath(warbandPath2) & "\Modules") Then
                 Return RemoveFileNameFromPath(warbandPath2) & "\Modules"
             Else
                 Return ""
@@ -259,7 +259,7 @@ Public Class ucSettings
         Else
             If vanillaPath <> "" And FolderExists(vanillaPath & "\Modules") Then
                 Return vanillaPath & "\Modules"
-            ElseIf FolderExists(warbandPath & "\Modules") Then
+            ElseIf warbandPath <> "" AndAlso FolderExists(RemoveFileNameFromPath(warbandPath) & "\Modules") Then
                 Return RemoveFileNameFromPath(warbandPath) & "\Modules"
             Else
                 Return ""
@@ -309,7 +309,7 @@ Public Class ucSettings
     ''' </summary>
     Public Function ReadRegistryValue(ByVal MainKey As RegistryKey, ByVal sKey As String, ByVal sKeyName As String, ByRef oNameValue As Object) As String
 
-        Dim udtRegistry As RegistryKey
+        Dim udtRegistry As RegistryKey = Nothing
         Dim sOutput As String = New [String]("")
         Try
             udtRegistry = MainKey.OpenSubKey(sKey, False)
@@ -320,6 +320,8 @@ Public Class ucSettings
                 sOutput = oNameValue.ToString
             End If
         Catch
+        Finally
+            If udtRegistry IsNot Nothing Then udtRegistry.Close()
         End Try
         Return sOutput
 

@@ -332,7 +332,7 @@ Public Class ucSettings
             Else
                 ' The UninstallString value still includes the file name, so only the trailing
                 ' segment is cut off before "\Modules" is appended.
-                If FolderExists(regKeyValueWarband2 & "\Modules") = True Then
+                If regKeyValueWarband2 <> "" AndAlso FolderExists(RemoveFileNameFromPath(regKeyValueWarband2) & "\Modules") = True Then
                     Return RemoveFileNameFromPath(regKeyValueWarband2) & "\Modules"
                 Else
                     Return ""
@@ -349,7 +349,7 @@ Public Class ucSettings
                 If regKeyValue1 <> "" And FolderExists(regKeyValue1 & "\Modules") = True Then
                     Return regKeyValue1 & "\Modules"
                 Else
-                    If FolderExists(regKeyValue2 & "\Modules") = True Then
+                    If regKeyValue2 <> "" AndAlso FolderExists(RemoveFileNameFromPath(regKeyValue2) & "\Modules") = True Then
                         Return RemoveFileNameFromPath(regKeyValue2) & "\Modules"
                     Else
                         Return ""
@@ -410,7 +410,7 @@ Public Class ucSettings
     ''' </summary>
     Public Function ReadRegistryValue(ByVal MainKey As RegistryKey, ByVal sKey As String, ByVal sKeyName As String, ByRef oNameValue As Object) As String
 
-        Dim oRegKey As Microsoft.Win32.RegistryKey
+        Dim oRegKey As Microsoft.Win32.RegistryKey = Nothing
         Dim sKeyClassType As String = New String("")
 
         Try
@@ -423,6 +423,8 @@ Public Class ucSettings
 
         Catch ex As Exception
             'Return the empty ClassType string!
+        Finally
+            If oRegKey IsNot Nothing Then oRegKey.Close()
         End Try
 
         Return sKeyClassType
