@@ -31,9 +31,8 @@ Public Class ucSieges
     ''' </summary>
     Public Sub UpdateLabels()
 
-        ' A siege multiplier of 0 leaves both labels as they were. The ladder divider's minimum of
-        ' 1 keeps its division off zero.
-        If numLadderDivider.Value > 0 And numSiegeTowerMultiplier.Value > 0 Then
+        ' The ladder divider's minimum of 1 keeps its division off zero.
+        If numLadderDivider.Value > 0 Then
             Dim ladderDivider As Integer = Convert.ToInt32(numLadderDivider.Value)
             Dim siegeTowerMultiplier As Integer = Convert.ToInt32(numSiegeTowerMultiplier.Value)
             Dim engiSkill As Integer = Convert.ToInt32(numEngiSkill.Value)
