@@ -43,12 +43,46 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub UncheckingMeetToMenuEntryThatEndsItsLineRemovesItAndLowersTheCount()
+        Dim folder As String = ModuleLoad.CopyStandIn("Native")
+        Dim menus As String = Path.Combine(folder, "menus.txt")
+        Dim lastEntry As String = "mno_stand_in_village_b  0  Stand-in_option_B.  0  . "
+        ModuleLoad.ReplaceInFile(menus, lastEntry, lastEntry & "mno_village_elder_meeting  0  Meet_with_the_Village_Elder.  0  . ")
+        Dim countBefore As Integer = CInt(ModuleLoad.FieldOfLine(menus, "menu_village ", 0, 523))
+        ModuleLoad.LoadModule(folder, Native)
+        Dim form As frmMain = ModuleLoad.MainForm
+        Assert.True(form.panQuestsVillage.chkAddMeetToMenu.Checked)
+
+        form.panQuestsVillage.chkAddMeetToMenu.Checked = False
+        ModuleLoad.AnswerMessageBoxes(Sub() form.btnSaveChanges.PerformClick(), DialogResult.Yes)
+
+        Dim lines As String() = IO.File.ReadAllLines(menus)
+        Assert.DoesNotContain("mno_village_elder_meeting", lines(Array.FindIndex(lines, Function(line) line.StartsWith("menu_village ")) + 1))
+        Assert.Equal(countBefore - 1, CInt(ModuleLoad.FieldOfLine(menus, "menu_village ", 0, 523)))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithZeroSiegeProsperityLossChanceStillWritesTheOtherChanges()
+        Dim folder As String = ModuleLoad.CopyStandIn("Native")
+        ModuleLoad.LoadModule(folder, Native)
+        Dim form As frmMain = ModuleLoad.MainForm
+        form.panProsperityGeneral.numLossUnderSiegeChance.Value = 0
+        form.panTaxInefficiency.numMaxInefficiency.Value = 70
+
+        ModuleLoad.AnswerMessageBoxes(Sub() form.btnSaveChanges.PerformClick(), DialogResult.Yes)
+
+        Assert.Contains("Tweaks saved successfully!", Global.My.MyProject.Forms.LoadingProgress.txtLoadingProgress.Text)
+        Assert.Equal("70", ModuleLoad.FieldOfLine(Path.Combine(folder, "presentations.txt"), "prsnt_budget_report ", 1, 1237))
+    End Sub
+
+    <Fact>
     Public Sub ExportThenImportIntoFreshLoadRestoresValues()
         ModuleLoad.LoadModule(ModuleLoad.CopyStandIn("Native"), Native)
         Dim form As frmMain = ModuleLoad.MainForm
         form.panTaxInefficiency.numMaxInefficiency.Value = 70
         ModuleLoad.LootersRow(form).Item("Relation gain/loss") = 7
         form.panCompanionManagement.chkWeHangDeserters.Checked = False
+        form.panFactionColors.lblPlayerFactionColor.BackColor = Drawing.Color.FromArgb(255, 1, 2, 3)
         Dim exportFile As String = Path.GetTempFileName()
         Dim exporter As New TweakExporter
         ModuleLoad.SetPrivate(exporter, "tweakData", LoadedTweakData())
@@ -64,6 +98,18 @@ Public Class SaveTests
         Assert.Equal(70D, form.panTaxInefficiency.numMaxInefficiency.Value)
         Assert.Equal("7", ModuleLoad.LootersRow(form).Item("Relation gain/loss").ToString())
         Assert.False(form.panCompanionManagement.chkWeHangDeserters.Checked)
+        Assert.Equal(Drawing.Color.FromArgb(255, 1, 2, 3), form.panFactionColors.lblPlayerFactionColor.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub ImportEndingOnASectionHeaderKeepsTheValuesAbove()
+        ModuleLoad.LoadModule(ModuleLoad.CopyStandIn("Native"), Native)
+        Dim importFile As String = Path.GetTempFileName()
+        IO.File.WriteAllLines(importFile, {"# STANDARD TWEAK VALUES", "TaxInefficiency_MaxInefficiency = 70", "", "# FACTION COLOR VALUES"})
+
+        Import(importFile)
+
+        Assert.Equal(70D, ModuleLoad.MainForm.panTaxInefficiency.numMaxInefficiency.Value)
     End Sub
 
     <Fact>
