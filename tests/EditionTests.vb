@@ -1,4 +1,4 @@
-' Issue 5: the other editions' tweak databases, each through the program's own load of its stand-in module.
+' The other editions' tweak databases, each through the program's own load of its stand-in module.
 Public Class EditionTests
     <Fact>
     Public Sub MountAndBladeNativeLoadsItsValues()

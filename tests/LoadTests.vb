@@ -1,4 +1,4 @@
-' Issue 3: Load Module (Warband) -> Native 1.143 on a copy of stubs/modules/Native fills the panels
+' Load Module (Warband) -> Native 1.143 on a copy of stubs/modules/Native fills the panels
 ' from the tweak database, and a tweak whose line doesn't fit is listed as disabled.
 Public Class LoadTests
     Private Const Native As String = "WARBAND:  Native 1.143"

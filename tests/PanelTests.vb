@@ -1,4 +1,4 @@
-' Issue 6: the panel actions and live helpers.
+' The panel actions and live helpers.
 Public Class PanelTests
     <Fact>
     Public Sub BattleContinuationReplacesMissionTemplatesAfterBackup()

@@ -1,4 +1,4 @@
-' Issue 4: Save Changes, Export and Import on a temp copy of stubs/modules/Native.
+' Save Changes, Export and Import on a temp copy of stubs/modules/Native.
 Public Class SaveTests
     Private Const Native As String = "WARBAND:  Native 1.143"
     Private Const LootersLine As String = "dlga_mayor_looters_quest_destroyed_2:close_window "
