@@ -309,19 +309,19 @@ Public Class ucSettings
     ''' </summary>
     Public Function ReadRegistryValue(ByVal MainKey As RegistryKey, ByVal sKey As String, ByVal sKeyName As String, ByRef oNameValue As Object) As String
 
-        Dim udtRegistry As RegistryKey = Nothing
+        Dim regKey As RegistryKey = Nothing
         Dim sOutput As String = New [String]("")
         Try
-            udtRegistry = MainKey.OpenSubKey(sKey, False)
-            If udtRegistry Is Nothing Then
+            regKey = MainKey.OpenSubKey(sKey, False)
+            If regKey Is Nothing Then
                 Throw New Exception("提供的注册码不存在！")
             Else
-                oNameValue = udtRegistry.GetValue(sKeyName)
+                oNameValue = regKey.GetValue(sKeyName)
                 sOutput = oNameValue.ToString
             End If
         Catch
         Finally
-            If udtRegistry IsNot Nothing Then udtRegistry.Close()
+            If regKey IsNot Nothing Then regKey.Close()
         End Try
         Return sOutput
 

@@ -55,9 +55,9 @@ Public Class CalculationTweaks
             If tweakLevelModifier.OriginalValue <> "" Then
                 ' Rows.Find needs SpecialTable to have a primary key; with no matching row nothing
                 ' is converted.
-                Dim subtractMe As DataRow = _specialData.SpecialTable.Rows.Find("AIPartySize_LevelModifierToSubtract")
-                If subtractMe IsNot Nothing Then
-                    Dim subtractValue As Integer = CInt(subtractMe(_specialData.SpecialValueColumn))
+                Dim subtractRow As DataRow = _specialData.SpecialTable.Rows.Find("AIPartySize_LevelModifierToSubtract")
+                If subtractRow IsNot Nothing Then
+                    Dim subtractValue As Integer = CInt(subtractRow(_specialData.SpecialValueColumn))
                     ' The shown value is the stored value minus the special value, so 30 with 10
                     ' to subtract is shown as 20.
                     DatabaseTest.UpdateTweakControl(tweakLevelModifier, CStr(CDbl(tweakLevelModifier.OriginalValue) - subtractValue))
@@ -138,8 +138,8 @@ Public Class CalculationTweaks
                     ' Ten is subtracted before dividing and the result is taken from 1. Values of
                     ' 60 and 100 give (60 - 10) / 100 = 0.5, shown as 50.
                     Dim fraction As Double = (mult - 10) / div
-                    Dim andATwist As Double = 1 - fraction
-                    Dim percent As Integer = CInt(andATwist * 100)
+                    Dim remainingFraction As Double = 1 - fraction
+                    Dim percent As Integer = CInt(remainingFraction * 100)
 
                     DatabaseTest.UpdateTweakControl(multiplier, CStr(percent))
                 End If

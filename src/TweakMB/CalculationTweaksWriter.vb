@@ -65,15 +65,15 @@ Public Class CalculationTweaksWriter
         Dim tweakLevelModifier As SingleTweak = DatabaseTest.FindTweakByName("AIPartySize_LevelModifier")
         If tweakLevelModifier IsNot Nothing Then
             If tweakLevelModifier.OriginalValue <> "" Then
-                Dim subtractMe As DataRow = _specialData.SpecialTable.Rows.Find("AIPartySize_LevelModifierToSubtract")
-                If subtractMe IsNot Nothing Then
-                    Dim keepMe As String = _writer.GetNewValue(tweakLevelModifier)
-                    If keepMe <> "" Then
-                        If keepMe <> tweakLevelModifier.OriginalValueControl Then
-                            Dim subtractValue As Integer = CInt(subtractMe(_specialData.SpecialValueColumn))
+                Dim subtractRow As DataRow = _specialData.SpecialTable.Rows.Find("AIPartySize_LevelModifierToSubtract")
+                If subtractRow IsNot Nothing Then
+                    Dim newLevelModifier As String = _writer.GetNewValue(tweakLevelModifier)
+                    If newLevelModifier <> "" Then
+                        If newLevelModifier <> tweakLevelModifier.OriginalValueControl Then
+                            Dim subtractValue As Integer = CInt(subtractRow(_specialData.SpecialValueColumn))
                             ' Adds back the special value subtracted on load, so a shown 20 with
                             ' 10 to subtract is stored as 30.
-                            _writer.AddValueToModuleText(tweakLevelModifier, CStr(CDbl(keepMe) + subtractValue))
+                            _writer.AddValueToModuleText(tweakLevelModifier, CStr(CDbl(newLevelModifier) + subtractValue))
                         End If
                     End If
                 End If

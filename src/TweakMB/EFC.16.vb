@@ -8,30 +8,30 @@ Partial Public Class EFC
 ''' </summary>
 Public ReadOnly Property itm_barbed_arrows() As Integer
             Get
-				Dim dType As String
+				Dim selectedMod As String
 				' The mod is read on every access, so the result follows the current selection
 				' rather than the selection when the structure was created.
-				dType = frmMain.modType
+				selectedMod = frmMain.modType
 				' Each literal must match frmMain.modType character for character, including the
 				' doubled space after the colon and before "(default)". A label that differs in
 				' any character falls through to 0.
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 27
-				If dType = "WARBAND:  Native 1.134" Then Return 27
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 27
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 27
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 27
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 27
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 27
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 27
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 27
-				If dType = "M&B:  Native 1.011  (default)" Then Return 27
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 27
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 27
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 27
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 27
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 27
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 27
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 27
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 27
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 27
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 27
 				' Reached for an unlisted label, an empty string or Nothing, since VB's = treats
 				' Nothing as an empty string. Callers get 0, not an exception, so they cannot tell
 				' an unknown mod from a real code of 0.
@@ -45,25 +45,25 @@ Public ReadOnly Property itm_barbed_arrows() As Integer
 ''' </summary>
 Public ReadOnly Property itm_bodkin_arrows() As Integer
             Get
-				Dim dType As String
-				dType = frmMain.modType
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 27
-				If dType = "WARBAND:  Native 1.134" Then Return 27
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 27
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 27
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 27
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 27
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 27
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 27
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 27
-				If dType = "M&B:  Native 1.011  (default)" Then Return 27
+				Dim selectedMod As String
+				selectedMod = frmMain.modType
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 27
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 27
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 27
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 27
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 27
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 27
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 27
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 27
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 27
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 27
 				Return 0
             End Get
         End Property
@@ -73,25 +73,25 @@ Public ReadOnly Property itm_bodkin_arrows() As Integer
 ''' </summary>
 Public ReadOnly Property itm_practice_arrows_2() As Integer
             Get
-				Dim dType As String
-				dType = frmMain.modType
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 27
-				If dType = "WARBAND:  Native 1.134" Then Return 27
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 27
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 27
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 27
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 27
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 27
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 27
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 27
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 27
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 27
-				If dType = "M&B:  Native 1.011  (default)" Then Return 27
+				Dim selectedMod As String
+				selectedMod = frmMain.modType
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 27
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 27
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 27
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 27
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 27
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 27
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 27
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 27
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 27
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 27
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 27
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 27
 				Return 0
             End Get
         End Property
@@ -102,25 +102,25 @@ Public ReadOnly Property itm_practice_arrows_2() As Integer
 ''' </summary>
 Public ReadOnly Property itm_tutorial_throwing_daggers() As Integer
             Get
-				Dim dType As String
-				dType = frmMain.modType
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 23
-				If dType = "WARBAND:  Native 1.134" Then Return 23
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 23
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 23
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 23
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 23
-				If dType = "M&B:  Native 1.011  (default)" Then Return 23
+				Dim selectedMod As String
+				selectedMod = frmMain.modType
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 23
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 23
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 23
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 23
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 23
 				Return 0
             End Get
         End Property
@@ -130,25 +130,25 @@ Public ReadOnly Property itm_tutorial_throwing_daggers() As Integer
 ''' </summary>
 Public ReadOnly Property itm_practice_throwing_daggers() As Integer
             Get
-				Dim dType As String
-				dType = frmMain.modType
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 23
-				If dType = "WARBAND:  Native 1.134" Then Return 23
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 23
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 23
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 23
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 23
-				If dType = "M&B:  Native 1.011  (default)" Then Return 23
+				Dim selectedMod As String
+				selectedMod = frmMain.modType
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 23
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 23
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 23
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 23
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 23
 				Return 0
             End Get
         End Property
@@ -159,25 +159,25 @@ Public ReadOnly Property itm_practice_throwing_daggers() As Integer
 ''' </summary>
 Public ReadOnly Property itm_practice_throwing_daggers_100_amount() As Integer
             Get
-				Dim dType As String
-				dType = frmMain.modType
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 23
-				If dType = "WARBAND:  Native 1.134" Then Return 23
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 23
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 23
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 23
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 23
-				If dType = "M&B:  Native 1.011  (default)" Then Return 23
+				Dim selectedMod As String
+				selectedMod = frmMain.modType
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 23
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 23
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 23
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 23
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 23
 				Return 0
             End Get
         End Property
@@ -188,25 +188,25 @@ Public ReadOnly Property itm_practice_throwing_daggers_100_amount() As Integer
 ''' </summary>
 Public ReadOnly Property itm_throwing_daggers() As Integer
             Get
-				Dim dType As String
-				dType = frmMain.modType
-				If dType = "WARBAND:  Native 1.143  (default)" Then Return 23
-				If dType = "WARBAND:  Native 1.134" Then Return 23
-				If dType = "WARBAND:  1257 AD 0.95pre10" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.332" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.335" Then Return 23
-				If dType = "WARBAND:  Brytenwalda 1.36" Then Return 23
-				If dType = "WARBAND:  Custom Commander 1.326" Then Return 23
-				If dType = "WARBAND:  Diplomacy 3.3.2" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
-				If dType = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
-				If dType = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
-				If dType = "WF&S:  Native 1.143  (default)" Then Return 23
-				If dType = "WF&S:  Native 1.138 - 1.139" Then Return 23
-				If dType = "M&B:  Native 1.011  (default)" Then Return 23
+				Dim selectedMod As String
+				selectedMod = frmMain.modType
+				If selectedMod = "WARBAND:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WARBAND:  Native 1.134" Then Return 23
+				If selectedMod = "WARBAND:  1257 AD 0.95pre10" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.332" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.335" Then Return 23
+				If selectedMod = "WARBAND:  Brytenwalda 1.36" Then Return 23
+				If selectedMod = "WARBAND:  Custom Commander 1.326" Then Return 23
+				If selectedMod = "WARBAND:  Diplomacy 3.3.2" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.30" Then Return 23
+				If selectedMod = "WARBAND:  Floris Mod Pack 2.40" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.204" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.205" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.3 - 3.301" Then Return 23
+				If selectedMod = "WARBAND:  Prophesy of Pendor 3.41" Then Return 23
+				If selectedMod = "WF&S:  Native 1.143  (default)" Then Return 23
+				If selectedMod = "WF&S:  Native 1.138 - 1.139" Then Return 23
+				If selectedMod = "M&B:  Native 1.011  (default)" Then Return 23
 				Return 0
             End Get
         End Property

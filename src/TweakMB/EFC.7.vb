@@ -13,35 +13,35 @@ Partial Public Class EFC
                 ' No starting value is set, so the Integer default of 0 is what comes back when no
                 ' Case matches. A result of 0 therefore means the label is not listed here, not
                 ' that the entry is at index 0.
-                Dim bActive As Integer
+                Dim value As Integer
                 ' Each Case compares the whole label, including the double space after the colon
                 ' and before "(default)". If a label in frmMain differs by even one space, it
                 ' falls through to 0.
                 Select Case frmMain.modType
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 17
-                    Case "WARBAND:  Native 1.134" : bActive = 17
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 17
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 17
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 17
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 17
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 17
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 17
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 17
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 17
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 17
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 17
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 17
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 17
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 17
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 17
+                    Case "WARBAND:  Native 1.143  (default)" : value = 17
+                    Case "WARBAND:  Native 1.134" : value = 17
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 17
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 17
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 17
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 17
+                    Case "WARBAND:  Custom Commander 1.326" : value = 17
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 17
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 17
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 17
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 17
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 17
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 17
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 17
+                    Case "WF&S:  Native 1.143  (default)" : value = 17
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 17
 
                     ' The M&B Native labels sit one index lower than the Warband labels for every
                     ' entry in this structure, for example 16 against 17 here.
-                    Case "M&B:  Native 1.011  (default)" : bActive = 16
+                    Case "M&B:  Native 1.011  (default)" : value = 16
 
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
         ''' <summary>
@@ -51,32 +51,32 @@ Partial Public Class EFC
         ''' </summary>
         Public ReadOnly Property dlga_lord_bring_back_runaway_serfs_failed_1b_close_window As Integer
             Get
-                Dim bActive As Integer
+                Dim value As Integer
                 Select Case frmMain.modType
                     ' These values are listed per label even though they are all equal. A mod
                     ' whose dialog data is shifted can then get its own number without changing
                     ' the others.
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 31
-                    Case "WARBAND:  Native 1.134" : bActive = 31
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 31
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 31
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 31
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 31
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 31
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 31
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 31
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 31
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 31
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 31
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 31
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 31
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 31
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 31
+                    Case "WARBAND:  Native 1.143  (default)" : value = 31
+                    Case "WARBAND:  Native 1.134" : value = 31
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 31
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 31
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 31
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 31
+                    Case "WARBAND:  Custom Commander 1.326" : value = 31
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 31
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 31
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 31
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 31
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 31
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 31
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 31
+                    Case "WF&S:  Native 1.143  (default)" : value = 31
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 31
 
-                    Case "M&B:  Native 1.011  (default)" : bActive = 30
+                    Case "M&B:  Native 1.011  (default)" : value = 30
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
         ''' <summary>
@@ -84,30 +84,30 @@ Partial Public Class EFC
         ''' </summary>
         Public ReadOnly Property dlga_lord_start_lord_generic_mission_completed_2 As Integer
             Get
-                Dim bActive As Integer
+                Dim value As Integer
                 Select Case frmMain.modType
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 40
-                    Case "WARBAND:  Native 1.134" : bActive = 40
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 40
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 40
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 40
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 40
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 40
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 40
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 40
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 40
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 40
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 40
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 40
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 40
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 40
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 40
+                    Case "WARBAND:  Native 1.143  (default)" : value = 40
+                    Case "WARBAND:  Native 1.134" : value = 40
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 40
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 40
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 40
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 40
+                    Case "WARBAND:  Custom Commander 1.326" : value = 40
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 40
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 40
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 40
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 40
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 40
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 40
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 40
+                    Case "WF&S:  Native 1.143  (default)" : value = 40
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 40
 
-                    Case "M&B:  Native 1.011  (default)" : bActive = 39
+                    Case "M&B:  Native 1.011  (default)" : value = 39
 
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
         ''' <summary>
@@ -115,30 +115,30 @@ Partial Public Class EFC
         ''' </summary>
         Public ReadOnly Property dlga_lord_start_lord_follow_spy_failed As Integer
             Get
-                Dim bActive As Integer
+                Dim value As Integer
                 Select Case frmMain.modType
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 46
-                    Case "WARBAND:  Native 1.134" : bActive = 46
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 46
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 46
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 46
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 46
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 46
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 46
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 46
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 46
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 46
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 46
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 46
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 46
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 46
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 46
+                    Case "WARBAND:  Native 1.143  (default)" : value = 46
+                    Case "WARBAND:  Native 1.134" : value = 46
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 46
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 46
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 46
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 46
+                    Case "WARBAND:  Custom Commander 1.326" : value = 46
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 46
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 46
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 46
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 46
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 46
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 46
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 46
+                    Case "WF&S:  Native 1.143  (default)" : value = 46
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 46
 
-                    Case "M&B:  Native 1.011  (default)" : bActive = 45
+                    Case "M&B:  Native 1.011  (default)" : value = 45
 
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
         ''' <summary>
@@ -148,30 +148,30 @@ Partial Public Class EFC
         ''' </summary>
         Public ReadOnly Property dlga_lord_start_lord_follow_spy_half_completed_1 As Integer
             Get
-                Dim bActive As Integer
+                Dim value As Integer
                 Select Case frmMain.modType
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 64
-                    Case "WARBAND:  Native 1.134" : bActive = 64
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 64
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 64
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 64
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 64
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 64
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 64
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 64
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 64
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 64
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 64
+                    Case "WARBAND:  Native 1.143  (default)" : value = 64
+                    Case "WARBAND:  Native 1.134" : value = 64
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 64
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 64
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 64
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 64
+                    Case "WARBAND:  Custom Commander 1.326" : value = 64
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 64
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 64
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 64
+                    Case "WF&S:  Native 1.143  (default)" : value = 64
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 64
 
-                    Case "M&B:  Native 1.011  (default)" : bActive = 63
+                    Case "M&B:  Native 1.011  (default)" : value = 63
 
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
         ''' <summary>
@@ -180,30 +180,30 @@ Partial Public Class EFC
         ''' </summary>
         Public ReadOnly Property dlga_lord_start_lord_follow_spy_half_completed As Integer
             Get
-                Dim bActive As Integer
+                Dim value As Integer
                 Select Case frmMain.modType
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 64
-                    Case "WARBAND:  Native 1.134" : bActive = 64
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 64
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 64
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 64
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 64
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 64
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 64
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 64
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 64
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 64
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 64
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 64
+                    Case "WARBAND:  Native 1.143  (default)" : value = 64
+                    Case "WARBAND:  Native 1.134" : value = 64
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 64
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 64
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 64
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 64
+                    Case "WARBAND:  Custom Commander 1.326" : value = 64
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 64
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 64
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 64
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 64
+                    Case "WF&S:  Native 1.143  (default)" : value = 64
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 64
 
-                    Case "M&B:  Native 1.011  (default)" : bActive = 63
+                    Case "M&B:  Native 1.011  (default)" : value = 63
 
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
         ''' <summary>
@@ -212,30 +212,30 @@ Partial Public Class EFC
         ''' </summary>
         Public ReadOnly Property dlga_lord_start_lord_follow_spy_completed As Integer
             Get
-                Dim bActive As Integer
+                Dim value As Integer
                 Select Case frmMain.modType
-                    Case "WARBAND:  Native 1.143  (default)" : bActive = 69
-                    Case "WARBAND:  Native 1.134" : bActive = 69
-                    Case "WARBAND:  1257 AD 0.95pre10" : bActive = 69
-                    Case "WARBAND:  Brytenwalda 1.332" : bActive = 69
-                    Case "WARBAND:  Brytenwalda 1.335" : bActive = 69
-                    Case "WARBAND:  Brytenwalda 1.36" : bActive = 69
-                    Case "WARBAND:  Custom Commander 1.326" : bActive = 69
-                    Case "WARBAND:  Diplomacy 3.3.2" : bActive = 69
-                    Case "WARBAND:  Floris Mod Pack 2.30" : bActive = 69
-                    Case "WARBAND:  Floris Mod Pack 2.40" : bActive = 69
-                    Case "WARBAND:  Prophesy of Pendor 3.204" : bActive = 69
-                    Case "WARBAND:  Prophesy of Pendor 3.205" : bActive = 69
-                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : bActive = 69
-                    Case "WARBAND:  Prophesy of Pendor 3.41" : bActive = 69
-                    Case "WF&S:  Native 1.143  (default)" : bActive = 69
-                    Case "WF&S:  Native 1.138 - 1.139" : bActive = 69
+                    Case "WARBAND:  Native 1.143  (default)" : value = 69
+                    Case "WARBAND:  Native 1.134" : value = 69
+                    Case "WARBAND:  1257 AD 0.95pre10" : value = 69
+                    Case "WARBAND:  Brytenwalda 1.332" : value = 69
+                    Case "WARBAND:  Brytenwalda 1.335" : value = 69
+                    Case "WARBAND:  Brytenwalda 1.36" : value = 69
+                    Case "WARBAND:  Custom Commander 1.326" : value = 69
+                    Case "WARBAND:  Diplomacy 3.3.2" : value = 69
+                    Case "WARBAND:  Floris Mod Pack 2.30" : value = 69
+                    Case "WARBAND:  Floris Mod Pack 2.40" : value = 69
+                    Case "WARBAND:  Prophesy of Pendor 3.204" : value = 69
+                    Case "WARBAND:  Prophesy of Pendor 3.205" : value = 69
+                    Case "WARBAND:  Prophesy of Pendor 3.3 - 3.301" : value = 69
+                    Case "WARBAND:  Prophesy of Pendor 3.41" : value = 69
+                    Case "WF&S:  Native 1.143  (default)" : value = 69
+                    Case "WF&S:  Native 1.138 - 1.139" : value = 69
 
-                    Case "M&B:  Native 1.011  (default)" : bActive = 68
+                    Case "M&B:  Native 1.011  (default)" : value = 68
 
 
                 End Select
-                Return bActive
+                Return value
             End Get
         End Property
 
