@@ -310,7 +310,7 @@ Public Class ucSettings
     Public Function ReadRegistryValue(ByVal MainKey As RegistryKey, ByVal sKey As String, ByVal sKeyName As String, ByRef oNameValue As Object) As String
 
         Dim regKey As RegistryKey = Nothing
-        Dim sOutput As String = New [String]("")
+        Dim sOutput As String = ""
         Try
             regKey = MainKey.OpenSubKey(sKey, False)
             If regKey Is Nothing Then

@@ -411,7 +411,7 @@ Public Class ucSettings
     Public Function ReadRegistryValue(ByVal MainKey As RegistryKey, ByVal sKey As String, ByVal sKeyName As String, ByRef oNameValue As Object) As String
 
         Dim oRegKey As Microsoft.Win32.RegistryKey = Nothing
-        Dim sKeyClassType As String = New String("")
+        Dim keyValue As String = ""
 
         Try
             oRegKey = MainKey.OpenSubKey(sKey, False)
@@ -419,15 +419,15 @@ Public Class ucSettings
             If oRegKey Is Nothing Then Throw New Exception("The Registry SubKey provided doesnt exist!")
 
             oNameValue = oRegKey.GetValue(sKeyName)
-            sKeyClassType = oNameValue.ToString
+            keyValue = oNameValue.ToString
 
         Catch ex As Exception
-            'Return the empty ClassType string!
+            'Return the empty string!
         Finally
             If oRegKey IsNot Nothing Then oRegKey.Close()
         End Try
 
-        Return sKeyClassType
+        Return keyValue
 
     End Function
 
